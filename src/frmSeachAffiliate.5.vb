@@ -156,7 +156,7 @@ Partial Public Class frmSeachAffiliate
             End Select
 
             'キーワード検索結果の場合url作成
-            xmlNamespace = Text.Encoding.GetEncoding("utf-8")
+            xmlNamespace = System.Text.Encoding.GetEncoding("utf-8")
             Dim strKeyword As String = Me.txtRakutenSearchKeyword.Text
             url = "http://api.rakuten.co.jp/rws/1.12/rest?"
             url = url + "developerId=" + developerID
