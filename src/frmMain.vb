@@ -54,7 +54,6 @@ Public Class frmMain
 
         ' 編集中のセルを確定してからランキングタグ・KHPログイン情報を保存
         Try
-            Me.Validate()
             dgvRankingTag.EndEdit()
             dgvMakeLoginInfo.EndEdit()
             Me.BindingContext(dgvRankingTag.DataSource).EndCurrentEdit()
@@ -120,7 +119,8 @@ Public Class frmMain
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
-                rtbHtmlTag.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+                ' LoadFile's PlainText reads the system's default encoding
+                IO.File.WriteAllText(SaveFileDialog1.FileName, rtbHtmlTag.Text, System.Text.Encoding.Default)
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try

@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -14,6 +12,7 @@ Friend Class ModalDriver
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly pr_handled As New HashSet(Of Form)
     Private ReadOnly pr_handler As Action(Of Form)
+    Private pr_failure As Exception
     Private WithEvents pr_timer As New Timer With {.Interval = 50}
 
     Public Sub New(Optional ByVal handler As Action(Of Form) = Nothing)
@@ -25,16 +24,26 @@ Friend Class ModalDriver
         pr_handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.Modal AndAlso f.Visible AndAlso pr_handled.Add(f) Then
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                If text IsNot Nothing Then
-                    Messages.Add(CStr(text.GetValue(f)))
-                ElseIf pr_handler IsNot Nothing Then
-                    pr_handler(f)
-                End If
-                If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                ' Handled outside the tick: Mono does not tick a timer again while its Tick runs,
+                ' and the handler may open another modal window.
+                f.BeginInvoke(New MethodInvoker(Sub() pr_Handle(f)))
                 Return
             End If
         Next
+    End Sub
+
+    Private Sub pr_Handle(ByVal f As Form)
+        Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If text IsNot Nothing Then
+            Messages.Add(CStr(text.GetValue(f)))
+        ElseIf pr_handler IsNot Nothing Then
+            Try
+                pr_handler(f)
+            Catch ex As Exception
+                If pr_failure Is Nothing Then pr_failure = ex
+            End Try
+        End If
+        If Not f.IsDisposed AndAlso f.Visible Then f.Close()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -45,6 +54,7 @@ Friend Class ModalDriver
     Public Shared Function Run(ByVal action As Action, Optional ByVal handler As Action(Of Form) = Nothing) As List(Of String)
         Using driver As New ModalDriver(handler)
             action()
+            If driver.pr_failure IsNot Nothing Then Throw New Exception("In a dialog: " & driver.pr_failure.Message, driver.pr_failure)
             Return driver.Messages
         End Using
     End Function
@@ -68,6 +78,55 @@ Friend Module TestData
         Directory.CreateDirectory(data)
         Directory.CreateDirectory(pb_strTemplateFolderPath)
         Return root
+    End Function
+
+End Module
+
+''' <summary>Starts the main window as the program does, and drives its grids and file dialogs.</summary>
+Friend Module Program
+
+    ''' <summary>The program's default instance of its main window, shown (its Load reads the Data folder).</summary>
+    Friend Function StartMain() As frmMain
+        Dim main = Global.MisaRo.My.MyProject.Forms.frmMain
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>Closes the main window (it saves what it saves on close) and starts a new one.</summary>
+    Friend Function Restart(ByVal main As frmMain) As frmMain
+        main.Close()
+        Return StartMain()
+    End Function
+
+    ''' <summary>Clicks a grid cell as the mouse would: the grid raises CellContentClick.</summary>
+    Friend Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>Types a value into a grid cell in place.</summary>
+    Friend Sub TypeInCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
+        grid.CurrentCell = grid(column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.NotifyCurrentCellDirty(True)
+    End Sub
+
+    ''' <summary>Answers Mono's open or save file dialog with a path.</summary>
+    Friend Sub AnswerFileDialog(ByVal dialog As Form, ByVal path As String)
+        Dim controls = dialog.Controls.Cast(Of Control)()
+        controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+    End Sub
+
+    ''' <summary>Raises Activated as a window manager's focus does; Xvfb has no window manager.</summary>
+    Friend Sub Activate(ByVal form As Form)
+        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The first cells of a grid row, as text.</summary>
+    Friend Function RowText(ByVal grid As DataGridView, ByVal row As Integer, ByVal count As Integer) As String()
+        Return Enumerable.Range(0, count).Select(Function(i) grid(i, row).Value.ToString()).ToArray()
     End Function
 
 End Module
