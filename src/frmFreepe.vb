@@ -171,7 +171,7 @@ Public Class frmFreepe
                     pr_AutoSetting_AttoPoket()
                 Case "mp7"
                     pr_AutoSetting_mp7()
-                Case "KHP"
+                Case "khp"
                     pr_AutoSetting_khp()
                 Case Else
                     MsgBox("本ツールでは対応していない無料ホームページサービスです。", MsgBoxStyle.Exclamation)

@@ -237,6 +237,7 @@ Partial Class frmMain
         Me.SplitContainer1.Panel2.Controls.Add(Me.AxDHTMLEditer)
         Me.SplitContainer1.Size = New System.Drawing.Size(976, 600)
         Me.SplitContainer1.SplitterDistance = 488
+        Me.SplitContainer1.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
         '
         'rtbHtmlTag
         '
