@@ -457,12 +457,12 @@ Partial Public Class frmSeachAffiliate
             Dim dgvColumnAmazonNewUrl As New DataGridViewLinkColumn
             dgvColumnAmazonNewUrl.Name = "Amazon商品URL"
             dgvColumnAmazonNewUrl.Width = 250
-            dgvColumnAmazonNewUrl.LinkBehavior = System.Windows.Forms.LinkBehavior.AlwaysUnderline
             ' Without TrackVisitedState, setting LinkVisited in the click handler would not change
             ' how the link looks.
             dgvColumnAmazonNewUrl.TrackVisitedState = True
             dgvColumnAmazonNewUrl.ReadOnly = True
             dgvAmazonSearchResultArea.Columns.Add(dgvColumnAmazonNewUrl)
+            dgvColumnAmazonNewUrl.LinkBehavior = System.Windows.Forms.LinkBehavior.AlwaysUnderline  ' after Add: Mono's setter needs the grid
 
 
             '料金（新商品）

@@ -556,10 +556,10 @@ Partial Public Class frmSeachAffiliate
             Dim dgvRakutenUrlColumn As New DataGridViewLinkColumn
             dgvRakutenUrlColumn.Name = "楽天商品URL"
             dgvRakutenUrlColumn.Width = 230
-            dgvRakutenUrlColumn.LinkBehavior = LinkBehavior.AlwaysUnderline
             dgvRakutenUrlColumn.TrackVisitedState = True
             dgvRakutenUrlColumn.ReadOnly = True
             dgvRakutenSearchResultArea.Columns.Add(dgvRakutenUrlColumn)
+            dgvRakutenUrlColumn.LinkBehavior = LinkBehavior.AlwaysUnderline  ' after Add: Mono's setter needs the grid
 
             Dim dgvRakutenValueColumn As New DataGridViewTextBoxColumn
             dgvRakutenValueColumn.Name = "RakutenValue"

@@ -430,11 +430,11 @@ Partial Public Class frmSeachAffiliate
             With LinkCol
                 .Name = "楽天ランキング商品URL"
                 .Width = 230
-                .LinkBehavior = System.Windows.Forms.LinkBehavior.AlwaysUnderline
                 ' Visited links change to the visited color.
                 .TrackVisitedState = True
                 .ReadOnly = True
                 Me.dgvRakutenRankingSearchResultArea.Columns.Add(LinkCol)
+                .LinkBehavior = System.Windows.Forms.LinkBehavior.AlwaysUnderline  ' after Add: Mono's setter needs the grid
             End With
 
             Dim RakutenValueCol As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -482,11 +482,11 @@ Partial Public Class frmSeachAffiliate
             Dim Column8 As New DataGridViewLinkColumn
             Column8.Name = "電脳卸商品URL"
             Column8.Width = 230
-            Column8.LinkBehavior = LinkBehavior.AlwaysUnderline
             ' Clicked links change to the visited colour for as long as the row exists.
             Column8.TrackVisitedState = True
             Column8.ReadOnly = True
             dgvDennouSearchResultArea.Columns.Add(Column8)
+            Column8.LinkBehavior = LinkBehavior.AlwaysUnderline  ' after Add: Mono's setter needs the grid
 
             Dim Column13 As New DataGridViewTextBoxColumn
             Column13.Name = "DennouValue"
