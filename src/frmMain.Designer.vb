@@ -58,6 +58,7 @@ Partial Class frmMain
         Me.dgvRankingData = New System.Windows.Forms.DataGridView
         Me.dgvRankingTag = New System.Windows.Forms.DataGridView
         Me.dgvMakeLoginInfo = New System.Windows.Forms.DataGridView
+        Me.tabEditer.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
@@ -296,6 +297,7 @@ Partial Class frmMain
         Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "MisaRo"
+        Me.tabEditer.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -6,6 +6,8 @@ Public Class MainWindowTests
     Public Sub NewPageIsBuiltIntoTheSourceAndTheEditor()
         UseNewDataFolder()
         Dim main = StartMain()
+        ' The source box opens at its designed width: narrower, Mono's word wrap fails to paint a pasted tag.
+        Assert.Equal(488, main.rtbHtmlTag.Width)
         ModalDriver.Run(Sub() main.tsbNewPage.PerformClick(),
             Sub(f)
                 Dim page = CType(f, frmSettingNewPage)
