@@ -274,6 +274,7 @@ Partial Class frmMain
         '
         'dgvRankingTag
         '
+        Me.dgvRankingTag.AllowUserToAddRows = False
         Me.dgvRankingTag.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvRankingTag.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvRankingTag.Name = "dgvRankingTag"
@@ -281,6 +282,7 @@ Partial Class frmMain
         '
         'dgvMakeLoginInfo
         '
+        Me.dgvMakeLoginInfo.AllowUserToAddRows = False
         Me.dgvMakeLoginInfo.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvMakeLoginInfo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvMakeLoginInfo.Name = "dgvMakeLoginInfo"

@@ -20,6 +20,8 @@ Public Class frmMain
             "結果", "ランキングID", "サイトタイトル", "サイトURL", "サイト紹介文", "カテゴリ", "メールアドレス", "パスワード")
         dgvRankingTag.DataSource = pr_dtbReadXmlData(pb_strRankingTagXmlDataPath, "RankingTag", "ランキングタグ")
         dgvMakeLoginInfo.DataSource = pr_dtbReadXmlData(pb_strMakeLoginInfoXmlDataPath, "MakeLoginInfo", "ログインID", "パスワード")
+        Call pr_AddBlankRow(dgvRankingTag, Nothing)
+        Call pr_AddBlankRow(dgvMakeLoginInfo, Nothing)
 
         ' 待機時間の読み込み
         Call pb_strReadWaitTimeOutXmlData()
@@ -61,9 +63,33 @@ Public Class frmMain
         Catch ex As Exception
         End Try
 
+        ' 入力用の空行は保存しない
+        Call pr_RemoveBlankRows(dgvRankingTag)
+        Call pr_RemoveBlankRows(dgvMakeLoginInfo)
+
         Call pb_WriteRankingTagXmlData()
         Call pb_WriteMakeLoginInfoXmlData()
 
+    End Sub
+
+    ''' <summary>
+    ''' The ranking tag and KHP login grids take new rows in a blank row at their end, and get the
+    ''' next one as soon as an edit begins there. Mono's own new row of a bound grid adds a blank row
+    ''' before the typed one, loses rows and can end the program, so those grids don't show it.
+    ''' </summary>
+    Private Sub pr_AddBlankRow(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgvRankingTag.CellBeginEdit, dgvMakeLoginInfo.CellBeginEdit
+        Dim dgvGrid = CType(sender, DataGridView)
+        If e Is Nothing OrElse e.RowIndex = dgvGrid.RowCount - 1 Then
+            CType(dgvGrid.DataSource, DataTable).Rows.Add()
+        End If
+    End Sub
+
+    ''' <summary>Removes the rows that hold no value, the blank entry row among them.</summary>
+    Private Sub pr_RemoveBlankRows(ByVal prm_dgvGrid As DataGridView)
+        Dim dtbGrid = CType(prm_dgvGrid.DataSource, DataTable)
+        For Each drwRow As DataRow In dtbGrid.Select()
+            If drwRow.ItemArray.All(Function(objValue) objValue.ToString() = "") Then dtbGrid.Rows.Remove(drwRow)
+        Next
     End Sub
 
     ''' <summary>Shows a default instance modally, then disposes it so that the next open loads it anew.</summary>
@@ -102,7 +128,10 @@ Public Class frmMain
     End Sub
 
     Private Sub tsbRankingTag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbRankingTag.Click
+        ' 貼付一覧は同じ表を表示するため、入力用の空行を外して開く
+        Call pr_RemoveBlankRows(dgvRankingTag)
         Call pr_ShowDialog(frmPasteRankingTag)
+        Call pr_AddBlankRow(dgvRankingTag, Nothing)
     End Sub
 
     ''' <summary>Saves the HTML source as plain text, the form that the manual's template load reads back.</summary>

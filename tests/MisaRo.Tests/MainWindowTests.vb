@@ -129,15 +129,21 @@ Public Class MainWindowTests
     Public Sub RankingTagAndKhpLoginInfoTypedAreSavedOnCloseAndTheTagPastedAfterRestart()
         UseNewDataFolder()
         Dim main = StartMain()
-        TypeInCell(main.dgvRankingTag, 0, 0, "<a href=""http://rank.example/"">rank</a>")
-        TypeInCell(main.dgvMakeLoginInfo, 0, 0, "khpuser")
+        TypeNewRows(main.dgvRankingTag, "<a href=""http://rank.example/"">rank</a>", "TAG-2")
+        TypeNewRows(main.dgvMakeLoginInfo, "khpuser")
 
         main = Restart(main)
-        ' Under Mono the grid commits a blank row when its new row is entered, so the typed values
-        ' stand in the row after it.
-        Dim row = main.dgvRankingTag.RowCount - 2
-        Assert.Equal("khpuser", main.dgvMakeLoginInfo(0, main.dgvMakeLoginInfo.RowCount - 2).Value)
-        ModalDriver.Run(Sub() main.tsbRankingTag.PerformClick(), Sub(f) ClickCell(CType(f, frmPasteRankingTag).dgvRankingTag, 0, row))
+        TypeNewRows(main.dgvRankingTag, "TAG-3")
+        main = Restart(main)
+        Dim saved = Function(file As String) XDocument.Load(file).Root.Elements().Select(Function(x) x.Value)
+        Assert.Equal({"<a href=""http://rank.example/"">rank</a>", "TAG-2", "TAG-3"}, saved(pb_strRankingTagXmlDataPath))
+        Assert.Equal({"khpuser"}, saved(pb_strMakeLoginInfoXmlDataPath))
+        ModalDriver.Run(Sub() main.tsbRankingTag.PerformClick(),
+            Sub(f)
+                Dim tags = CType(f, frmPasteRankingTag).dgvRankingTag
+                Assert.Equal(3, tags.RowCount)
+                ClickCell(tags, 0, 0)
+            End Sub)
         Assert.Equal("<a href=""http://rank.example/"">rank</a><br>" & vbCrLf, main.rtbHtmlTag.Text)
         main.Close()
     End Sub

@@ -104,12 +104,23 @@ Friend Module Program
             .Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
-    ''' <summary>Types a value into a grid cell in place.</summary>
-    Friend Sub TypeInCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
-        grid.CurrentCell = grid(column, row)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        grid.NotifyCurrentCellDirty(True)
+    ''' <summary>
+    ''' Enters rows as a user does: clicks the grid's last row, then for each text types it key by key
+    ''' (the first key down starts the edit, each character goes on to the editing box) and presses
+    ''' Return there, which moves on to the next row.
+    ''' </summary>
+    Friend Sub TypeNewRows(ByVal grid As DataGridView, ByVal ParamArray texts() As String)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim cell = grid.GetCellDisplayRectangle(0, grid.RowCount - 1, False)
+        GetType(DataGridView).GetMethod("OnMouseDown", flags).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+        Dim key = GetType(Control).GetMethod("ProcessKeyEventArgs", flags)
+        For Each text As String In texts
+            key.Invoke(grid, {Message.Create(grid.Handle, &H100, New IntPtr(Keys.A), IntPtr.Zero)})
+            For Each c As Char In text
+                key.Invoke(grid, {Message.Create(grid.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Next
+            grid.EditingControl.PreProcessMessage(Message.Create(grid.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+        Next
     End Sub
 
     ''' <summary>Answers Mono's open or save file dialog with a path.</summary>
