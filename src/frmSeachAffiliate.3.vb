@@ -299,11 +299,12 @@ Partial Public Class frmSeachAffiliate
 
 #Region "電脳卸ページ"
     ''' <summary>
-    ''' Fetches with whatever page the Dennou page box already holds, because this button does not
-    ''' set it to 1 first.
+    ''' Starts a new Dennou search at page 1, as the Amazon and Rakuten searches do, because the
+    ''' Dennou paging buttons also change only this box before fetching.
     ''' </summary>
     Private Sub btmDennouSearchStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btmDennouSearchStart.Click
         Try
+            tstxtDennouPage1.Text = 1
             pr_GetDennouRss()
         Catch ex As Exception
         End Try

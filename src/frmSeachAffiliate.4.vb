@@ -295,7 +295,8 @@ Partial Public Class frmSeachAffiliate
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(1)
 
-                ' This is called once for each top-level child of the response, not once per Item.
+                ' Called once for each top-level child of the response; each Item below starts its
+                ' prices again from "-".
                 pr_IniAmazonValue()
                 If xmlAmazonNode.Name = "Items" Then
 
@@ -323,6 +324,8 @@ Partial Public Class frmSeachAffiliate
                         System.Threading.Thread.Sleep(1)
 
                         If xmlAmazonCntNode.Name = "Item" Then
+                            pr_strAmazonNewPrice = "-"
+                            pr_strAmazonOldPrice = "-"
 
                             ' If the image element or its download fails, the image field is left
                             ' unchanged and the row is still added.

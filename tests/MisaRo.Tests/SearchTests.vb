@@ -62,6 +62,9 @@ Public Class SearchTests
         Assert.Equal("8", search.tslAmazonProductsCount.Text)
         Assert.Equal(8, grid.RowCount)
         Assert.Equal({"980", "1280", "1780"}, Column(grid, 4).Take(3))
+        ' An item with no used price shows "-" and new-only stock, whatever the row before it had.
+        Assert.Equal({"500", "-"}, Column(grid, 5).Take(2))
+        Assert.Equal({"有", "有(新品)"}, Column(grid, 6).Take(2))
         Assert.Equal("http://www.amazon.co.jp/dp/p03?tag=assoc-22", grid(3, 0).Value)
         Assert.IsAssignableFrom(Of Drawing.Image)(grid(1, 0).Value)
 
@@ -127,6 +130,16 @@ Public Class SearchTests
 
         ClickCell(grid, 0, 1)
         Assert.Equal(CStr(grid(9, 1).Value), main.rtbHtmlTag.Text)
+
+        ' A new search after paging starts again at page 1.
+        search.txtDennouSearchKeyword.Text = "widget"
+        search.btmDennouSearchStart.PerformClick()
+        search.tsbDennouPageNext.PerformClick()
+        Assert.Equal(5, grid.RowCount)
+        search.txtDennouSearchKeyword.Text = "widget W1"
+        search.btmDennouSearchStart.PerformClick()
+        Assert.Equal("1", search.tstxtDennouPage1.Text)
+        Assert.Equal(10, grid.RowCount)
     End Sub
 
     <Fact>
