@@ -135,11 +135,11 @@ Public Class frmAffiliateIdList
         End Try
 
         Try
-            ' Errors from the write are swallowed, so the completion message below appears even
-            ' when saving fails.
+            ' A failed write shows its error instead of the completion message below.
             pb_WriteAffiliateIdListXmlData()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
         MsgBox("更新処理が完了しました。", MsgBoxStyle.Information)

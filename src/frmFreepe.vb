@@ -302,6 +302,7 @@ Public Class frmFreepe
             Next element
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
 
@@ -473,6 +474,7 @@ Public Class frmFreepe
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
 
         End Try
@@ -618,6 +620,7 @@ Public Class frmFreepe
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
 
         End Try
@@ -795,6 +798,8 @@ Public Class frmFreepe
                 End If
             Next element
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
         'トップ本文の部分を編集
@@ -864,6 +869,7 @@ Public Class frmFreepe
             Next element
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
 
@@ -1010,6 +1016,7 @@ Public Class frmFreepe
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
 
         End Try

@@ -179,7 +179,7 @@ Public Class frmRankingSite
             Call pb_WriteRankingDataXmlData()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
@@ -213,7 +213,7 @@ Public Class frmRankingSite
             Call pb_WriteRankingDataXmlData()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 

@@ -19,7 +19,7 @@ Partial Public Class frmSeachAffiliate
         Try
             ' The page box is parsed first because the page-range check further down needs a
             ' number. An Exit Sub here returns before the grid is cleared, so earlier results stay
-            ' visible.
+            ' visible; so does a page box that is not a number, which the Catch reports.
             dblPage = Double.Parse(tstxtAmazonPage1.Text)
             If pb_bolChkNull(pb_strAmazonAffiliateID) Then
                 MsgBox("AmazonトラッキングIDが設定されていないため" & vbCrLf & "商品情報を取得することができません。", MsgBoxStyle.Exclamation)
@@ -46,6 +46,8 @@ Partial Public Class frmSeachAffiliate
                 Exit Sub
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
         End Try
 
         Dim dtmNow As Date
@@ -77,8 +79,8 @@ Partial Public Class frmSeachAffiliate
         Dim strAmazonAdded As String
         Dim strAmazonAddUrl As String
 
-        ' Any exception from here on, such as a network or XML failure, lands in the empty Catch
-        ' at the end. The search then stops with no message, and the grid stays cleared.
+        ' Any exception from here on, such as a network or XML failure, lands in the Catch at the
+        ' end. The search then stops with its message, and the grid stays cleared.
         Try
             version = "2007-10-29"
             operation = "ItemSearch"
@@ -91,6 +93,8 @@ Partial Public Class frmSeachAffiliate
             associateId = pb_strAmazonAffiliateID
 
             'AWSAccessKeyIdとSecretKeyとAssociateIdが取得する。
+            ' The page is disabled until the search ends, so no other search runs inside it.
+            tabAmazonPage.Enabled = False
             dgvAmazonSearchResultArea.Rows.Clear()
             ' This value is not sent as the ResponseGroup parameter, which is fixed at Medium
             ' below. It is used only as the child element name to read when picking each item's
@@ -326,9 +330,12 @@ Partial Public Class frmSeachAffiliate
                         If xmlAmazonCntNode.Name = "Item" Then
                             pr_strAmazonNewPrice = "-"
                             pr_strAmazonOldPrice = "-"
+                            pr_imgAmazonProductImage = Nothing
+                            pr_strAmazonTitle = ""
+                            pr_strAmazonProductLinkUrl = ""
 
-                            ' If the image element or its download fails, the image field is left
-                            ' unchanged and the row is still added.
+                            ' If the image element or its download fails, the row is still added
+                            ' with no image.
                             Try
                                 pr_imgAmazonProductImage = pb_GetWebImage(xmlAmazonCntNode(responsegroup)("URL").InnerText)
                             Catch ex As Exception
@@ -361,10 +368,10 @@ Partial Public Class frmSeachAffiliate
                             ' URL element exists. Otherwise both stay empty, and the image-only
                             ' option yields an empty tag.
                             Try
-                                strAmazonAdded = "<img src=" & """" & xmlAmazonCntNode(responsegroup)("URL").InnerText & """" & _
-                                " " & "alt=" & """" & pr_strAmazonTitle & """" & _
+                                strAmazonAdded = "<img src=" & """" & HttpUtility.HtmlAttributeEncode(xmlAmazonCntNode(responsegroup)("URL").InnerText) & """" & _
+                                " " & "alt=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonTitle) & """" & _
                                 " " & "border=" & """" & "0" & """" & ">"
-                                strAmazonAddUrl = "<a href=" & """" & pr_strAmazonProductLinkUrl & """" & ">" & _
+                                strAmazonAddUrl = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
                                 strAmazonAdded & _
                                 "</a>"
                             Catch ex As Exception
@@ -378,17 +385,17 @@ Partial Public Class frmSeachAffiliate
                                     Case "画像リンク"
                                         pr_strAmazonHtmlTag = strAmazonAddUrl
                                     Case "テキストリンク"
-                                        pr_strAmazonHtmlTag = "<a href=" & """" & pr_strAmazonProductLinkUrl & """" & ">" & _
-                                        pr_strAmazonTitle & _
+                                        pr_strAmazonHtmlTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
+                                        HttpUtility.HtmlEncode(pr_strAmazonTitle) & _
                                         "</a>"
                                     Case "画像+テキストリンク"
-                                        pr_strAmazonHtmlTag = "<a href=" & """" & pr_strAmazonProductLinkUrl & """" & ">" & _
-                                        pr_strAmazonTitle & _
+                                        pr_strAmazonHtmlTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
+                                        HttpUtility.HtmlEncode(pr_strAmazonTitle) & _
                                         "</a>"
                                         pr_strAmazonHtmlTag = strAmazonAddUrl & "<br>" & pr_strAmazonHtmlTag
                                     Case Else
-                                        pr_strAmazonHtmlTag = "<a href=" & """" & pr_strAmazonProductLinkUrl & """" & ">" & _
-                                        pr_strAmazonTitle & _
+                                        pr_strAmazonHtmlTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
+                                        HttpUtility.HtmlEncode(pr_strAmazonTitle) & _
                                         "</a>"
                                         pr_strAmazonHtmlTag = strAmazonAddUrl & "<br>" & pr_strAmazonHtmlTag
                                 End Select
@@ -401,6 +408,9 @@ Partial Public Class frmSeachAffiliate
                 End If
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            tabAmazonPage.Enabled = True
         End Try
     End Sub
 

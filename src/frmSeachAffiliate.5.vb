@@ -10,15 +10,15 @@ Partial Public Class frmSeachAffiliate
 
     ''' <summary>
     ''' Checks settings and input, builds the item-search request URL, loads the XML reply and adds
-    ''' one search-grid row per Item element. The outer Try has an empty Catch, so any network,
-    ''' parse or XML error ends the method silently and leaves the grid as far as it got.
+    ''' one search-grid row per Item element. The outer Catch shows any network, parse or XML
+    ''' error, which ends the method and leaves the grid as far as it got.
     ''' </summary>
     Private Sub pr_GetRakutenRss()
         Try
 
             Dim dblTotal As Double
-            ' Parsed before the inner Try, so non-numeric page text throws to the outer handler
-            ' and the method ends with no message and no request.
+            ' Parsed before the inner Try, so non-numeric page text throws to the outer handler,
+            ' which shows the error, and no request is made.
             dblTotal = Double.Parse(Me.tstxtRakutenPage1.Text)
             Try
                 ' Each check shows a message and returns, which leaves the whole method even from
@@ -65,7 +65,9 @@ Partial Public Class frmSeachAffiliate
             Dim version As String = "2008-09-01"
 
             ' Cleared only after validation passes, so a rejected search keeps the old results,
-            ' while a failed load leaves the grid empty.
+            ' while a failed load leaves the grid empty. The page is disabled until the search
+            ' ends, so no other search runs inside it.
+            tabRakutenPage.Enabled = False
             dgvRakutenSearchResultArea.Rows.Clear()
             ' Name of the Item child element whose text is used twice: for the image fetched for
             ' the row and as the src of the img tag.
@@ -185,11 +187,10 @@ Partial Public Class frmSeachAffiliate
             ' named Body; any other child only triggers the reset and the count label update.
             For Each item As System.Xml.XmlNode In root.ChildNodes
                 ' DoEvents with a 1 ms sleep lets the form repaint during the long loop, and it
-                ' also lets other UI events, including another search, run in the middle of it.
+                ' also lets other UI events, such as another shop's search, run in the middle of it.
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(1)
-                ' Runs once per root child, not once per Item, so a field left unset by a missing
-                ' element carries the previous Item's value into the next row.
+                ' Runs once per root child; each Item below starts from these defaults again.
                 pr_IniRakutenValue()
                 ' Shows the count field as it stands before this child is read.
                 Me.tslRakutenProductsCount.Text = pr_strRakutenProductsCount
@@ -231,6 +232,7 @@ Partial Public Class frmSeachAffiliate
                                     Application.DoEvents()
                                     System.Threading.Thread.Sleep(1)
                                     If itemsChildNodes.Name = "Item" Then
+                                        pr_IniRakutenValue()
                                         Try
                                             ' Each element is read in its own Try, so one missing
                                             ' element does not stop the rest of the Item from
@@ -272,8 +274,8 @@ Partial Public Class frmSeachAffiliate
                                         Try
                                             ' Chr(34) supplies the double quotes around each
                                             ' attribute value.
-                                            Rakuten = "<img src=" + Chr(34) + itemsChildNodes(image).InnerText + Chr(34) + " alt=" + Chr(34) + pr_strRakutenTitle + Chr(34) + " border=" + Chr(34) + "0" + Chr(34) + ">"
-                                            RakutenImage = "<a href=" + Chr(34) + pr_strRakutenProductLinkUrl + Chr(34) + ">" + Rakuten + "</a>"
+                                            Rakuten = "<img src=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(itemsChildNodes(image).InnerText) + Chr(34) + " alt=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenTitle) + Chr(34) + " border=" + Chr(34) + "0" + Chr(34) + ">"
+                                            RakutenImage = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + Rakuten + "</a>"
                                         Catch ex As Exception
 
                                         End Try
@@ -287,12 +289,12 @@ Partial Public Class frmSeachAffiliate
                                                 Case "画像リンク"
                                                     pr_strRakutenHtmlTag = RakutenImage
                                                 Case "テキストリンク"
-                                                    pr_strRakutenHtmlTag = "<a href=" + Chr(34) + pr_strRakutenProductLinkUrl + Chr(34) + ">" + pr_strRakutenTitle + "</a>"
+                                                    pr_strRakutenHtmlTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + System.Web.HttpUtility.HtmlEncode(pr_strRakutenTitle) + "</a>"
                                                 Case "画像+テキストリンク"
-                                                    pr_strRakutenHtmlTag = "<a href=" + Chr(34) + pr_strRakutenProductLinkUrl + Chr(34) + ">" + pr_strRakutenTitle + "</a>"
+                                                    pr_strRakutenHtmlTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + System.Web.HttpUtility.HtmlEncode(pr_strRakutenTitle) + "</a>"
                                                     pr_strRakutenHtmlTag = RakutenImage + "<br>" + pr_strRakutenHtmlTag
                                                 Case Else
-                                                    pr_strRakutenHtmlTag = "<a href=" + Chr(34) + pr_strRakutenProductLinkUrl + Chr(34) + ">" + pr_strRakutenTitle + "</a>"
+                                                    pr_strRakutenHtmlTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + System.Web.HttpUtility.HtmlEncode(pr_strRakutenTitle) + "</a>"
                                                     pr_strRakutenHtmlTag = RakutenImage + "<br>" + pr_strRakutenHtmlTag
                                             End Select
                                         Catch ex As Exception
@@ -311,7 +313,9 @@ Partial Public Class frmSeachAffiliate
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            tabRakutenPage.Enabled = True
         End Try
     End Sub
 

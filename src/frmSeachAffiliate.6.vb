@@ -76,7 +76,9 @@ Partial Public Class frmSeachAffiliate
             str_version = "2009-04-15"
 
             ' Rows are cleared only after validation passes, so a rejected request keeps the
-            ' previous list.
+            ' previous list. The page is disabled until the search ends, so no other search runs
+            ' inside it.
+            tabRakutenRankingPage.Enabled = False
             dgvRakutenRankingSearchResultArea.Rows.Clear()
 
             ' The element name is held once because it is read twice for each item: for the bitmap
@@ -197,8 +199,8 @@ Partial Public Class frmSeachAffiliate
             ' RSSの読込
             Dim xml_settings As New XmlReaderSettings
             ' With DTD processing prohibited, a response carrying a DOCTYPE raises an exception
-            ' instead of being processed. That exception reaches the outer Catch, and the method
-            ' ends with the grid left empty.
+            ' instead of being processed. That exception reaches the outer Catch, which shows it,
+            ' and the method ends with the grid left empty.
             xml_settings.DtdProcessing = DtdProcessing.Prohibit
             ' XmlReader.Create fetches the URL itself, so the UI thread waits here until the whole
             ' response is read.
@@ -214,8 +216,8 @@ Partial Public Class frmSeachAffiliate
                 ' which also lets other event handlers run while the method is still working.
                 Application.DoEvents()
                 Threading.Thread.Sleep(1)
-                ' This is called once for each top-level node, not for each Item, so values read
-                ' for one item are still present when the next item is read.
+                ' Called once for each top-level node; each Item below starts from these defaults
+                ' again.
                 Call pr_IniRakutenRankingValue()
 
                 Try
@@ -249,6 +251,7 @@ Partial Public Class frmSeachAffiliate
                             Threading.Thread.Sleep(1)
 
                             If xml_node3.Name = "Item" Then
+                                Call pr_IniRakutenRankingValue()
 
                                 '順位
                                 Try
@@ -262,8 +265,7 @@ Partial Public Class frmSeachAffiliate
 
                                 '商品画像
                                 Try
-                                    ' Any failure in pb_GetWebImage leaves the previously stored
-                                    ' image in place for this row.
+                                    ' Any failure in pb_GetWebImage leaves this row with no image.
                                     pr_imgRakutenRankingProductImage = pb_GetWebImage(xml_node3(str_smallImageUrl).InnerText)
                                 Catch ex As Exception
 
@@ -313,12 +315,12 @@ Partial Public Class frmSeachAffiliate
 
                                 Try
                                     'タグ生成
-                                    htmlitem = "<img src=""" & xml_node3(str_smallImageUrl).InnerText & """ alt=""" & pr_strRakutenRankingTitle & """ border=""0"">"
+                                    htmlitem = "<img src=""" & HtmlAttributeEncode(xml_node3(str_smallImageUrl).InnerText) & """ alt=""" & HtmlAttributeEncode(pr_strRakutenRankingTitle) & """ border=""0"">"
 
                                     ' Wraps the image in an anchor. For example, URL U, image S
                                     ' and title T give <a href="U"><img src="S" alt="T"
-                                    ' border="0"></a>.
-                                    tmpHtml = "<a href=""" & pr_strRakutenRankingProductLinkUrl & """>" & htmlitem & "</a>"
+                                    ' border="0"></a>, each value HTML-encoded.
+                                    tmpHtml = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & htmlitem & "</a>"
 
                                 Catch ex As Exception
 
@@ -336,19 +338,19 @@ Partial Public Class frmSeachAffiliate
 
                                         Case "テキストリンク"
 
-                                            pr_strRakutenRankingHtmlTag = "<a href=""" & pr_strRakutenRankingProductLinkUrl & """>" & pr_strRakutenRankingTitle & "</a>"
+                                            pr_strRakutenRankingHtmlTag = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & HtmlEncode(pr_strRakutenRankingTitle) & "</a>"
 
 
                                         Case "画像+テキストリンク"
 
-                                            pr_strRakutenRankingHtmlTag = "<a href=""" & pr_strRakutenRankingProductLinkUrl & """>" & pr_strRakutenRankingTitle & "</a>"
+                                            pr_strRakutenRankingHtmlTag = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & HtmlEncode(pr_strRakutenRankingTitle) & "</a>"
                                             ' The image anchor comes first, then a line break,
                                             ' then the text anchor built on the previous line.
                                             pr_strRakutenRankingHtmlTag = tmpHtml & "<br>" & pr_strRakutenRankingHtmlTag
 
                                         Case Else
 
-                                            pr_strRakutenRankingHtmlTag = "<a href=""" & pr_strRakutenRankingProductLinkUrl & """>" & pr_strRakutenRankingTitle & "</a>"
+                                            pr_strRakutenRankingHtmlTag = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & HtmlEncode(pr_strRakutenRankingTitle) & "</a>"
                                             pr_strRakutenRankingHtmlTag = tmpHtml & "<br>" & pr_strRakutenRankingHtmlTag
 
                                     End Select
@@ -373,7 +375,9 @@ Partial Public Class frmSeachAffiliate
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            tabRakutenRankingPage.Enabled = True
         End Try
 
     End Sub

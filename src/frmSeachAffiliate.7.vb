@@ -57,6 +57,8 @@ Partial Public Class frmSeachAffiliate
 
             strAccessKey = pb_strDennouAccessCode
 
+            ' The page is disabled until the search ends, so no other search runs inside it.
+            Me.TabDennouPage.Enabled = False
             Me.dgvDennouSearchResultArea.Rows.Clear()
 
             Select Case Me.cmbDennouSortMode.Text
@@ -147,6 +149,7 @@ Partial Public Class frmSeachAffiliate
                         System.Threading.Thread.Sleep(1)
 
                         If nodVL2_Details.Name = "Details" Then
+                            pr_IniDennouValue()
 
                             Try
                                 Me.pr_imgDennouProductImage = pb_GetWebImage(nodVL2_Details.Item("ImageUrlMedium").InnerText)
@@ -252,6 +255,9 @@ Partial Public Class frmSeachAffiliate
             Next
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            Me.TabDennouPage.Enabled = True
         End Try
     End Sub
 

@@ -31,8 +31,7 @@ Public Class frmSettingFont
             ColorDialogA.CustomColors = New Integer() {8405247, 16744512, 8453952, 4227327}
             ColorDialogA.ShowHelp = True
 
-            ' On Cancel, MyColor stays empty, so the later assignment clears any colour already in
-            ' the text box.
+            ' On Cancel, MyColor stays empty, and the text box keeps its colour.
             If ColorDialogA.ShowDialog() = DialogResult.OK Then
                 MyColor = "#" & ColorDialogA.Color.R.ToString("X2") & _
                      ColorDialogA.Color.G.ToString("X2") & _
@@ -43,6 +42,8 @@ Public Class frmSettingFont
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
+
+        If MyColor = "" Then Exit Sub
 
         Try
             txtFontColor.Text = MyColor

@@ -13,8 +13,8 @@ Public Class frmSettingHr
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub btnHrColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHrColor.Click
-        ' strColor stays empty when the dialog is cancelled, so cancelling still writes an empty
-        ' string to txtHrColor and clears any colour typed earlier.
+        ' strColor stays empty when the dialog is cancelled, and txtHrColor then keeps any colour
+        ' typed earlier.
         Dim strColor As String = ""
 
         Try
@@ -34,6 +34,8 @@ Public Class frmSettingHr
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
+
+        If strColor = "" Then Exit Sub
 
         '色の設定
         Try

@@ -7,8 +7,7 @@
 ''' </summary>
 Public Class frmSettingMarquee
     Private Sub btnBgColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBgColor.Click
-        ' Stays empty when the dialog is cancelled, so cancelling clears any colour already in the
-        ' text box.
+        ' Stays empty when the dialog is cancelled, and the text box then keeps its colour.
         Dim str16 As String = ""
 
         Try
@@ -35,6 +34,8 @@ Public Class frmSettingMarquee
             ' Returning here leaves the text box as it was.
             Return
         End Try
+
+        If str16 = "" Then Return
 
         ''背景色を表示する
         Try

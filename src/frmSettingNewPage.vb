@@ -212,8 +212,7 @@ Public Class frmSettingNewPage
         '  --------------------------------------------------------------------------------
 
         Dim objColorDialog As ColorDialog       'カラーダイアログ
-        ' Stays empty if the user cancels. The Select Case below then writes "" into the target
-        ' box, clearing any colour it held.
+        ' Stays empty if the user cancels, and the target box then keeps any colour it held.
         Dim strHTMLColorCode As String = ""     '最終HtmlColorCode
 
         Try
@@ -248,6 +247,8 @@ Public Class frmSettingNewPage
             ' fails.
             Exit Sub
         End Try
+
+        If strHTMLColorCode = "" Then Exit Sub
 
         Try
             ' Overwrites whatever the user had typed in the matching box.

@@ -160,7 +160,7 @@ Public Class frmSiteData
         Try
             pb_WriteSiteXmlData()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -182,10 +182,10 @@ Public Class frmSiteData
         End Try
         Try
             ' Saves the whole list after the grid cells are updated, whether or not that update
-            ' succeeded.
+            ' succeeded, and shows a failed save.
             pb_WriteSiteXmlData()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

@@ -58,9 +58,10 @@ Public Class frmSiteLink
                 Dim strUrl As String
                 Dim strSiteKata As String
                 ' Grid column 3 gives the link text and column 5 gives the URL. For a title t and
-                ' URL u, the inserted text is <a href="u">t</a><br> followed by CRLF.
-                strTitle = dgv.Item(3, e.RowIndex).Value.ToString
-                strUrl = dgv.Item(5, e.RowIndex).Value.ToString
+                ' URL u, the inserted text is <a href="u">t</a><br> followed by CRLF, each value
+                ' HTML-encoded.
+                strTitle = System.Web.HttpUtility.HtmlEncode(dgv.Item(3, e.RowIndex).Value.ToString)
+                strUrl = System.Web.HttpUtility.HtmlAttributeEncode(dgv.Item(5, e.RowIndex).Value.ToString)
                 strSiteKata = ("<a href=""" + strUrl + """>" + strTitle + "</a><br>" + vbCrLf)
                 'rtbHtmlTagにテキストを追加
                 frmMain.rtbHtmlTag.SelectedText = strSiteKata

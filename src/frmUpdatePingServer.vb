@@ -48,10 +48,10 @@ Public Class frmUpdatePingServer
             PingServerListDatatable.Dispose()
 
             ' The message is shown only when every step before it succeeded. Any exception skips
-            ' it.
+            ' it and is shown instead.
             MsgBox("更新処理が完了しました。", MsgBoxStyle.Information)
         Catch ex As System.Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

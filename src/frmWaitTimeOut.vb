@@ -12,11 +12,11 @@ Public Class frmWaitTimeOut
 
 #End Region
 
-    ''' <summary>フォームのアクティブイベント</summary>
+    ''' <summary>フォームのロードイベント</summary>
     ''' <param name="sender">メイン画面</param>
     ''' <param name="e">イベント</param>
     ''' <remarks>フォームが呼び出された際の処理</remarks>
-    Private Sub frmWaitTimeOut_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmWaitTimeOut_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
         Try
@@ -84,7 +84,9 @@ Public Class frmWaitTimeOut
             MsgBox("更新処理が完了しました。", MsgBoxStyle.Information)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            cmbWaitTime.Focus()
+            Exit Sub
         End Try
 
         Try

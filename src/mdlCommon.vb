@@ -143,13 +143,11 @@ Module mdlCommon
                 '画像データを読み込む
                 Dim stream As Byte() = web.DownloadData(prm_strImageUrl)
 
-                'イメージに設定してみる
-                Using byteStream As New MemoryStream(stream)
+                'イメージに設定してみる（画像が使う間、ストリームは開いたままにする）
+                Dim byteStream As New MemoryStream(stream)
 
-                    ' イメージを格納
-                    pb_GetWebImage = Image.FromStream(byteStream)
-
-                End Using
+                ' イメージを格納
+                pb_GetWebImage = Image.FromStream(byteStream)
 
             End Using
 

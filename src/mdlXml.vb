@@ -10,7 +10,8 @@ Imports System.Text
 ''' between the shared pb_ variables and single-row tables. Each reader first resets its variables
 ''' to defaults, then lets DataSet.ReadXml fill a fresh DataSet and copies values out of the first
 ''' row, so a missing or malformed file leaves the defaults in place. Every writer overwrites its
-''' file, and every method swallows its exceptions, so callers get no error signal. Each single-row
+''' file. The site, ranking data, affiliate ID and wait time writers pass a failed save on to the
+''' dialog that called them; every other method swallows its exceptions. Each single-row
 ''' writer builds the exact table and column names its reader looks up, so those names must change
 ''' together.
 ''' </summary>
@@ -26,8 +27,8 @@ Module mdlXml
 
         ' Writes the DataTable bound to the site grid to the site XML path, replacing any existing
         ' file because append is False. DataTable.WriteXml needs the table to have a TableName. If
-        ' it has none, or DataSource is not a DataTable, the exception is swallowed and the save
-        ' is skipped without notice.
+        ' it has none, DataSource is not a DataTable or the file can't be written, the exception
+        ' goes on to the caller.
         Try
             Dim objDataTableToXml As New DataTable
 
@@ -49,6 +50,7 @@ Module mdlXml
             objDataTableToXml.Dispose()
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -61,7 +63,7 @@ Module mdlXml
     Public Sub pb_WriteRankingDataXmlData()
 
         ' Uses the same steps as the site save, but for the table bound to the ranking data grid
-        ' and the ranking data path.
+        ' and the ranking data path; a failure also goes on to the caller.
         Try
             Dim objDataTableToXml As New DataTable
 
@@ -83,6 +85,7 @@ Module mdlXml
             objDataTableToXml.Dispose()
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -95,7 +98,7 @@ Module mdlXml
     Public Sub pb_WriteRankingTagXmlData()
 
         ' Uses the same steps as the site save, but for the table bound to the ranking tag grid
-        ' and the ranking tag path.
+        ' and the ranking tag path, and a failure is swallowed.
         Try
             Dim objDataTableToXml As New DataTable
 
@@ -169,7 +172,7 @@ Module mdlXml
     Public Sub pb_WriteMakeLoginInfoXmlData()
 
         ' Uses the same steps as the site save, but for the table bound to the login info grid and
-        ' the login info path.
+        ' the login info path, and a failure is swallowed.
         Try
             Dim objDataTableToXml As New DataTable
 
@@ -394,10 +397,10 @@ Module mdlXml
             objSw.Dispose()
 
         Catch ex As Exception
+            Throw
         End Try
 
-        ' Placed outside the Try so the table is disposed even when a column add or the file write
-        ' fails.
+        ' Reached when the save succeeds; a failed column add or file write goes on to the caller.
         objDataTableToXml.Dispose()
 
     End Sub
@@ -494,9 +497,10 @@ Module mdlXml
 
 
         Catch ex As Exception
+            Throw
         End Try
 
-        ' Placed outside the Try so the table is disposed even when the file write fails.
+        ' Reached when the save succeeds; a failed file write goes on to the caller.
         objDataTableToXml.Dispose()
 
     End Sub

@@ -1,8 +1,8 @@
 ' Stand-in for the shopping servers that frmSeachAffiliate calls. It runs as an HTTP proxy and
 ' answers the proxy-form requests from a catalogue data file: it matches the keyword, applies the
 ' sort, genre, age, sex, condition and page parameters, gives the total count and pages, and
-' answers in the element names that the search window reads. Any other URL (a product image) gets
-' a small blank image. It does not check signatures or keys beyond their presence.
+' answers in the element names that the search window reads; a product marked NoImage comes with no
+' image element. Any other URL (a product image) gets a small blank image. It does not check signatures or keys beyond their presence.
 Public Class ShoppingServer
 
     Private ReadOnly pr_products As List(Of XElement)
@@ -68,6 +68,14 @@ Public Class ShoppingServer
         Return CStr(product.Element(name))
     End Function
 
+    ''' <summary>The product's image URL in an element of the given name (inside an element of the
+    ''' outer name, when one is given), or Nothing for a product marked NoImage.</summary>
+    Private Shared Function pr_Image(ByVal product As XElement, ByVal name As String, Optional ByVal outer As String = Nothing) As XElement
+        If product.Element("NoImage") IsNot Nothing Then Return Nothing
+        Dim image As New XElement(name, "http://img.shop.example/" & pr_Text(product, "Id") & ".png")
+        Return If(outer Is Nothing, image, New XElement(outer, image))
+    End Function
+
     Private Shared Function pr_Number(ByVal product As XElement, ByVal name As String) As Integer
         Dim value As Integer
         Integer.TryParse(pr_Text(product, name), value)
@@ -125,7 +133,7 @@ Public Class ShoppingServer
                 New XElement("TotalPages", pr_Pages(list.Count, 10)),
                 pr_Page(list, query("ItemPage"), 10).Select(Function(p) New XElement("Item",
                     New XElement("DetailPageURL", "http://www.amazon.co.jp/dp/" & pr_Text(p, "Id") & "?tag=" & query("AssociateTag")),
-                    New XElement("SmallImage", New XElement("URL", "http://img.shop.example/" & pr_Text(p, "Id") & ".png")),
+                    pr_Image(p, "URL", "SmallImage"),
                     New XElement("ItemAttributes", New XElement("Title", pr_Text(p, "Name"))),
                     New XElement("OfferSummary",
                         If(pr_Number(p, "Price") > 0, New XElement("LowestNewPrice", New XElement("Amount", pr_Text(p, "Price"))), Nothing),
@@ -144,7 +152,7 @@ Public Class ShoppingServer
             New XElement("itemPrice", pr_Text(p, "Price")),
             New XElement("affiliateRate", pr_Text(p, "AffiliateRate")),
             New XElement("affiliateUrl", "http://hb.afl.rakuten.co.jp/hgc/" & query("affiliateId") & "/?pc=http://item.rakuten.co.jp/shop/" & pr_Text(p, "Id")),
-            New XElement("smallImageUrl", "http://img.shop.example/" & pr_Text(p, "Id") & ".png"))
+            pr_Image(p, "smallImageUrl"))
     End Function
 
     Private Function pr_Rakuten(ByVal query As Specialized.NameValueCollection) As XElement
@@ -191,7 +199,7 @@ Public Class ShoppingServer
                 New XElement("ProductName", pr_Text(p, "Name")),
                 New XElement("ItemDetail", pr_Text(p, "Caption")),
                 New XElement("MobileURL", "http://m.d-064.com/item/" & pr_Text(p, "Id")),
-                New XElement("ImageUrlMedium", "http://img.shop.example/" & pr_Text(p, "Id") & ".png"),
+                pr_Image(p, "ImageUrlMedium"),
                 New XElement("Price", pr_Text(p, "Price")),
                 New XElement("StockInfinity", "0"),
                 New XElement("Stock", pr_Text(p, "Stock")),

@@ -155,7 +155,6 @@ Public Class MainWindowTests
         ModalDriver.Run(Sub() main.tsmiWaitTimeOut.PerformClick(),
             Sub(f)
                 Dim wait = CType(f, frmWaitTimeOut)
-                Activate(wait)
                 Assert.Equal("30", wait.cmbWaitTime.Text)
                 wait.cmbWaitTime.Text = "60"
                 wait.btnExcute.PerformClick()
@@ -164,10 +163,7 @@ Public Class MainWindowTests
         pb_intWaitTimeOut = 0
         main = Restart(main)
         Dim shown As String = Nothing
-        ModalDriver.Run(Sub() main.tsmiWaitTimeOut.PerformClick(), Sub(f)
-                                                               Activate(f)
-                                                               shown = CType(f, frmWaitTimeOut).cmbWaitTime.Text
-                                                           End Sub)
+        ModalDriver.Run(Sub() main.tsmiWaitTimeOut.PerformClick(), Sub(f) shown = CType(f, frmWaitTimeOut).cmbWaitTime.Text)
         Assert.Equal("60", shown)
         main.Close()
     End Sub

@@ -76,6 +76,11 @@ Public Class SearchTests
         Assert.Equal("スマホケース レザー", grid(2, 0).Value)
         search.tsbAmazonPageBack.PerformClick()
         Assert.Equal(10, grid.RowCount)
+        ' A page box that is not a number is reported, and the rows shown stay.
+        search.tstxtAmazonPage1.Text = "x"
+        Assert.Single(ModalDriver.Run(Sub() search.tsbAmazonPageRefresh.PerformClick()))
+        Assert.Equal(10, grid.RowCount)
+        search.tstxtAmazonPage1.Text = "1"
 
         main.rtbHtmlTag.Text = "[]"
         main.rtbHtmlTag.Select(1, 0)
@@ -83,6 +88,22 @@ Public Class SearchTests
         Assert.Equal("[" & CStr(grid(7, 0).Value) & "]", main.rtbHtmlTag.Text)
         Assert.Contains("<a href=""http://www.amazon.co.jp/dp/p03?tag=assoc-22"">スマホケース クリア</a>", main.rtbHtmlTag.Text)
         Assert.Equal(main.rtbHtmlTag.Text, main.AxDHTMLEditer.DocumentHTML)
+
+        ' An item with no image shows none, not the image of the item before it.
+        search.txtAmazonSearchKeyword.Text = "ノート"
+        search.btnAmaznonSearchStart.PerformClick()
+        Assert.Equal({"レターノート 8.5""x11""", "ノート 無地"}, Column(grid, 2))
+        Assert.IsAssignableFrom(Of Drawing.Image)(grid(1, 0).Value)
+        Assert.Null(grid(1, 1).Value)
+    End Sub
+
+    <Fact>
+    Public Sub IdsThatCannotBeSavedAreNotReportedSaved()
+        Directory.Delete(pb_strDataFolderPath, True)
+        Dim messages = ModalDriver.Run(Sub() search.tsbSetAffiliateID2.PerformClick(),
+                                       Sub(f) CType(f, frmAffiliateIdList).btnExcute.PerformClick())
+        Assert.Single(messages)
+        Assert.NotEqual("更新処理が完了しました。", messages(0))
     End Sub
 
     <Fact>
@@ -113,6 +134,14 @@ Public Class SearchTests
 
         ClickCell(grid, 0, 1)
         Assert.Equal(CStr(grid(8, 1).Value), main.rtbHtmlTag.Text)
+
+        ' A title with quotes goes into the tag HTML-encoded.
+        search.cmbRakutenRankingSex.Text = ""
+        search.cmbRakutenRankingProductGenreld.Text = "キッチン・日用品雑貨・文具"
+        search.btnRakutenRankingSearchStart.PerformClick()
+        Assert.Equal("レターノート 8.5""x11""", grid(3, 0).Value)
+        Assert.Contains(" alt=""レターノート 8.5&quot;x11&quot;"" ", CStr(grid(8, 0).Value))
+        Assert.EndsWith(">レターノート 8.5&quot;x11&quot;</a>", CStr(grid(8, 0).Value))
     End Sub
 
     <Fact>

@@ -130,11 +130,6 @@ Friend Module Program
         controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
     End Sub
 
-    ''' <summary>Raises Activated as a window manager's focus does; Xvfb has no window manager.</summary>
-    Friend Sub Activate(ByVal form As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>The first cells of a grid row, as text.</summary>
     Friend Function RowText(ByVal grid As DataGridView, ByVal row As Integer, ByVal count As Integer) As String()
         Return Enumerable.Range(0, count).Select(Function(i) grid(i, row).Value.ToString()).ToArray()
