@@ -93,8 +93,8 @@ Partial Public Class frmSeachAffiliate
             associateId = pb_strAmazonAffiliateID
 
             'AWSAccessKeyIdとSecretKeyとAssociateIdが取得する。
-            ' The page is disabled until the search ends, so no other search runs inside it.
-            tabAmazonPage.Enabled = False
+            ' The page's controls are disabled until the search ends, so no other search runs inside it.
+            SplitContainer2.Enabled = False
             dgvAmazonSearchResultArea.Rows.Clear()
             ' This value is not sent as the ResponseGroup parameter, which is fixed at Medium
             ' below. It is used only as the child element name to read when picking each item's
@@ -410,7 +410,7 @@ Partial Public Class frmSeachAffiliate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
-            tabAmazonPage.Enabled = True
+            SplitContainer2.Enabled = True
         End Try
     End Sub
 

@@ -65,9 +65,9 @@ Partial Public Class frmSeachAffiliate
             Dim version As String = "2008-09-01"
 
             ' Cleared only after validation passes, so a rejected search keeps the old results,
-            ' while a failed load leaves the grid empty. The page is disabled until the search
-            ' ends, so no other search runs inside it.
-            tabRakutenPage.Enabled = False
+            ' while a failed load leaves the grid empty. The page's controls are disabled until
+            ' the search ends, so no other search runs inside it.
+            SplitContainer4.Enabled = False
             dgvRakutenSearchResultArea.Rows.Clear()
             ' Name of the Item child element whose text is used twice: for the image fetched for
             ' the row and as the src of the img tag.
@@ -315,7 +315,7 @@ Partial Public Class frmSeachAffiliate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
-            tabRakutenPage.Enabled = True
+            SplitContainer4.Enabled = True
         End Try
     End Sub
 

@@ -76,9 +76,9 @@ Partial Public Class frmSeachAffiliate
             str_version = "2009-04-15"
 
             ' Rows are cleared only after validation passes, so a rejected request keeps the
-            ' previous list. The page is disabled until the search ends, so no other search runs
-            ' inside it.
-            tabRakutenRankingPage.Enabled = False
+            ' previous list. The page's controls are disabled until the search ends, so no other
+            ' search runs inside it.
+            SplitContainer16.Enabled = False
             dgvRakutenRankingSearchResultArea.Rows.Clear()
 
             ' The element name is held once because it is read twice for each item: for the bitmap
@@ -377,7 +377,7 @@ Partial Public Class frmSeachAffiliate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
-            tabRakutenRankingPage.Enabled = True
+            SplitContainer16.Enabled = True
         End Try
 
     End Sub

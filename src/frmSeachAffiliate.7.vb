@@ -57,8 +57,8 @@ Partial Public Class frmSeachAffiliate
 
             strAccessKey = pb_strDennouAccessCode
 
-            ' The page is disabled until the search ends, so no other search runs inside it.
-            Me.TabDennouPage.Enabled = False
+            ' The page's controls are disabled until the search ends, so no other search runs inside it.
+            Me.SplitContainer15.Enabled = False
             Me.dgvDennouSearchResultArea.Rows.Clear()
 
             Select Case Me.cmbDennouSortMode.Text
@@ -257,7 +257,7 @@ Partial Public Class frmSeachAffiliate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
-            Me.TabDennouPage.Enabled = True
+            Me.SplitContainer15.Enabled = True
         End Try
     End Sub
 
