@@ -93,7 +93,8 @@ Partial Public Class frmSeachAffiliate
             associateId = pb_strAmazonAffiliateID
 
             'AWSAccessKeyIdとSecretKeyとAssociateIdが取得する。
-            ' The page's controls are disabled until the search ends, so no other search runs inside it.
+            ' The page's controls are disabled until the search ends, so no other search runs
+            ' inside it.
             SplitContainer2.Enabled = False
             dgvAmazonSearchResultArea.Rows.Clear()
             ' This value is not sent as the ResponseGroup parameter, which is fixed at Medium
@@ -300,7 +301,7 @@ Partial Public Class frmSeachAffiliate
                 System.Threading.Thread.Sleep(1)
 
                 ' Called once for each top-level child of the response; each Item below starts its
-                ' prices again from "-".
+                ' prices again from "-", with no title, link or image.
                 pr_IniAmazonValue()
                 If xmlAmazonNode.Name = "Items" Then
 

@@ -57,7 +57,8 @@ Partial Public Class frmSeachAffiliate
 
             strAccessKey = pb_strDennouAccessCode
 
-            ' The page's controls are disabled until the search ends, so no other search runs inside it.
+            ' The page's controls are disabled until the search ends, so no other search runs
+            ' inside it.
             Me.SplitContainer15.Enabled = False
             Me.dgvDennouSearchResultArea.Rows.Clear()
 
