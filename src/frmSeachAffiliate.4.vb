@@ -300,8 +300,8 @@ Partial Public Class frmSeachAffiliate
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(1)
 
-                ' Called once for each top-level child of the response; each Item below starts its
-                ' prices again from "-", with no title, link or image.
+                ' Called once for each top-level child of the response; each Item below starts from
+                ' these defaults again.
                 pr_IniAmazonValue()
                 If xmlAmazonNode.Name = "Items" Then
 
@@ -329,11 +329,7 @@ Partial Public Class frmSeachAffiliate
                         System.Threading.Thread.Sleep(1)
 
                         If xmlAmazonCntNode.Name = "Item" Then
-                            pr_strAmazonNewPrice = "-"
-                            pr_strAmazonOldPrice = "-"
-                            pr_imgAmazonProductImage = Nothing
-                            pr_strAmazonTitle = ""
-                            pr_strAmazonProductLinkUrl = ""
+                            pr_IniAmazonValue()
 
                             ' If the image element or its download fails, the row is still added
                             ' with no image.

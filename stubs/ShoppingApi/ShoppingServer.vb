@@ -2,7 +2,8 @@
 ' answers the proxy-form requests from a catalogue data file: it matches the keyword, applies the
 ' sort, genre, age, sex, condition and page parameters, gives the total count and pages, and
 ' answers in the element names that the search window reads; a product marked NoImage comes with no
-' image element. Any other URL (a product image) gets a small blank image. It does not check signatures or keys beyond their presence.
+' image element. Any other URL (a product image) gets a small blank image. It does not check
+' signatures or keys beyond their presence.
 Public Class ShoppingServer
 
     Private ReadOnly pr_products As List(Of XElement)
