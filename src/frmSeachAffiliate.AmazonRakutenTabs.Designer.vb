@@ -1,5 +1,4 @@
 Partial Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents tabAmazonPage As System.Windows.Forms.TabPage

@@ -12,7 +12,6 @@ Imports System.Collections.Generic
 
 
 Partial Public Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
     Private Sub pr_GetAmazonRSS()
         Dim dblPage As Double

@@ -4,7 +4,6 @@ Imports System.Threading
 Imports MisaRo.mdlCommon
 
 Partial Public Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
 #Region "自動ログイン関連処理"
     ''' <summary>

@@ -1,5 +1,4 @@
 Partial Public Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
 #Region "Amazon変数"
 

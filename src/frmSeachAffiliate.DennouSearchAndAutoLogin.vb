@@ -6,7 +6,6 @@ Imports System.IO
 Imports System.Threading
 
 Partial Public Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
 #Region "電脳卸"
 

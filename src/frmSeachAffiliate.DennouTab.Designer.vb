@@ -1,5 +1,4 @@
 Partial Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents SplitContainer15 As System.Windows.Forms.SplitContainer
     Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox

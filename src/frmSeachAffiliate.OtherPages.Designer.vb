@@ -1,5 +1,4 @@
 Partial Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip

@@ -1,5 +1,4 @@
 Partial Public Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
 #Region " 楽天検索結果変数 "
 #End Region

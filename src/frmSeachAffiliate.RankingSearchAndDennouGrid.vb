@@ -6,7 +6,6 @@ Imports System.Threading
 Imports System.Web.HttpUtility
 
 Partial Public Class frmSeachAffiliate
-    Inherits System.Windows.Forms.Form
 
     'タブ番号 ４．楽天ランキングRSS
     '=====================================================
