@@ -7,7 +7,7 @@ Partial Public Class frmSeachAffiliate
     ''' any column builder skips every later call, including the ID list read, and the empty Catch
     ''' leaves no trace of the failure.
     ''' </summary>
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSeachAffiliate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

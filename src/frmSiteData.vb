@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 ''' blank and appends a new row instead.
 ''' </summary>
 Public Class frmSiteData
-    Private Sub frmBlogData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSiteData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Columns are read by position: 0 login ID, 1 password, 2 title, 3 service, 4 URL, 5
             ' post file, 6 image path. If any read throws, the remaining fields stay blank and the

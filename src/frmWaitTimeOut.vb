@@ -16,7 +16,7 @@ Public Class frmWaitTimeOut
     ''' <param name="sender">メイン画面</param>
     ''' <param name="e">イベント</param>
     ''' <remarks>フォームが呼び出された際の処理</remarks>
-    Private Sub frmWaitTimeOut_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmWaitTimeOut_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
         Try
