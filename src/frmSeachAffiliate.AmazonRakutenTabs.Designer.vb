@@ -4,7 +4,7 @@ Partial Class frmSeachAffiliate
     Friend WithEvents tabAmazonPage As System.Windows.Forms.TabPage
     Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents btnAmaznonSearchStart As System.Windows.Forms.Button
+    Friend WithEvents btnAmazonSearchStart As System.Windows.Forms.Button
     Friend WithEvents cmbAmazonSearchSort As System.Windows.Forms.ComboBox
     Friend WithEvents lblAmazonSearchSort As System.Windows.Forms.Label
     Friend WithEvents cmbAmazonSearchIndex As System.Windows.Forms.ComboBox
@@ -14,7 +14,7 @@ Partial Class frmSeachAffiliate
     Friend WithEvents txtAmazonSearchKeyword As System.Windows.Forms.TextBox
     Friend WithEvents lblAmazonSearchKeyword As System.Windows.Forms.Label
     Friend WithEvents cmbAmazonProductImageSize As System.Windows.Forms.ComboBox
-    Friend WithEvents lblProductAmazonImageSize As System.Windows.Forms.Label
+    Friend WithEvents lblAmazonProductImageSize As System.Windows.Forms.Label
     Friend WithEvents dgvAmazonSearchResultArea As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
@@ -35,8 +35,8 @@ Partial Class frmSeachAffiliate
     Friend WithEvents btnRakutenSearchStart As System.Windows.Forms.Button
     Friend WithEvents cmbRakutenSearchSort As System.Windows.Forms.ComboBox
     Friend WithEvents lblRakutenSearchSort As System.Windows.Forms.Label
-    Friend WithEvents cmbRakuteProductGenreld As System.Windows.Forms.ComboBox
-    Friend WithEvents lblRakuteProductGenreld As System.Windows.Forms.Label
+    Friend WithEvents cmbRakutenProductGenreId As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRakutenProductGenreId As System.Windows.Forms.Label
     Friend WithEvents txtRakutenSearchKeyword As System.Windows.Forms.TextBox
     Friend WithEvents lblRakutenSearchKeyword As System.Windows.Forms.Label
     Friend WithEvents dgvRakutenSearchResultArea As System.Windows.Forms.DataGridView

@@ -90,7 +90,7 @@ Partial Public Class frmSeachAffiliate
 
 #Region "Amazonコントロール"
     '検索開始
-    Private Sub btnAmaznonSearchStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmaznonSearchStart.Click
+    Private Sub btnAmazonSearchStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmazonSearchStart.Click
         Try
             ' Sets the page box to 1 before fetching. The Back and Next buttons below change only
             ' this box before calling the same fetch, so without this reset a new search would
@@ -301,7 +301,7 @@ Partial Public Class frmSeachAffiliate
     ''' Starts a new Dennou search at page 1, as the Amazon and Rakuten searches do, because the
     ''' Dennou paging buttons also change only this box before fetching.
     ''' </summary>
-    Private Sub btmDennouSearchStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btmDennouSearchStart.Click
+    Private Sub btnDennouSearchStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDennouSearchStart.Click
         Try
             tstxtDennouPage1.Text = 1
             pr_GetDennouRss()
@@ -326,9 +326,9 @@ Partial Public Class frmSeachAffiliate
     Private Sub tsbDennouPageNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDennouPageNext.Click
         Try
             If tslDennouProductsCount.Text <= 0 Then Exit Sub
-            ' The last-page value for Dennou comes from the label tstxtDennouPage2, compared as
+            ' The last-page value for Dennou comes from the label tslDennouPage2, compared as
             ' text with the page box.
-            If tstxtDennouPage1.Text = tstxtDennouPage2.Text Then
+            If tstxtDennouPage1.Text = tslDennouPage2.Text Then
                 Exit Sub
             Else
                 tstxtDennouPage1.Text = tstxtDennouPage1.Text + 1

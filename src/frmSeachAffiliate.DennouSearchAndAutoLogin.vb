@@ -14,11 +14,11 @@ Partial Public Class frmSeachAffiliate
         Try
             '単品検索処理
 
-            Dim dblDennouSerchPage1 As Double
-            Dim dblDennouSerchPage2 As Double
+            Dim dblDennouSearchPage1 As Double
+            Dim dblDennouSearchPage2 As Double
 
-            dblDennouSerchPage1 = Double.Parse(Me.tstxtDennouPage1.Text)
-            dblDennouSerchPage2 = Double.Parse(Me.tstxtDennouPage2.Text)
+            dblDennouSearchPage1 = Double.Parse(Me.tstxtDennouPage1.Text)
+            dblDennouSearchPage2 = Double.Parse(Me.tslDennouPage2.Text)
 
             Try
 
@@ -33,14 +33,14 @@ Partial Public Class frmSeachAffiliate
                     Exit Sub
                 End If
 
-                If dblDennouSerchPage1 <= 0 Then
-                    MsgBox("1から" & Me.tstxtDennouPage2.Text & "の間で入力してください。", MsgBoxStyle.Critical)
+                If dblDennouSearchPage1 <= 0 Then
+                    MsgBox("1から" & Me.tslDennouPage2.Text & "の間で入力してください。", MsgBoxStyle.Critical)
                     Me.tstxtDennouPage1.Focus()
                     Exit Sub
                 End If
 
-                If dblDennouSerchPage1 > dblDennouSerchPage2 Then
-                    MsgBox("1から" & Me.tstxtDennouPage2.Text & "の間で入力してください。", MsgBoxStyle.Critical)
+                If dblDennouSearchPage1 > dblDennouSearchPage2 Then
+                    MsgBox("1から" & Me.tslDennouPage2.Text & "の間で入力してください。", MsgBoxStyle.Critical)
                     Me.tstxtDennouPage1.Focus()
                     Exit Sub
                 End If
@@ -139,7 +139,7 @@ Partial Public Class frmSeachAffiliate
                 pr_IniDennouValue()
 
                 Me.tslDennouProductsCount.Text = nodVL1_Responce.Item("TotalItems").InnerText
-                Me.tstxtDennouPage2.Text = nodVL1_Responce.Item("TotalPages").InnerText
+                Me.tslDennouPage2.Text = nodVL1_Responce.Item("TotalPages").InnerText
 
                 If nodVL1_Responce.Name = "Responce" Then
 

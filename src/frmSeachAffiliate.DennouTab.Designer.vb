@@ -4,7 +4,7 @@ Partial Class frmSeachAffiliate
     Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
     Friend WithEvents cmbDennouSortMode As System.Windows.Forms.ComboBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
-    Friend WithEvents btmDennouSearchStart As System.Windows.Forms.Button
+    Friend WithEvents btnDennouSearchStart As System.Windows.Forms.Button
     Friend WithEvents cmbDennouSort As System.Windows.Forms.ComboBox
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents txtDennouSearchKeyword As System.Windows.Forms.TextBox
@@ -18,7 +18,7 @@ Partial Class frmSeachAffiliate
     Friend WithEvents tsbDennouPageNext As System.Windows.Forms.ToolStripButton
     Friend WithEvents tstxtDennouPage1 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripLabel24 As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents tstxtDennouPage2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslDennouPage2 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripLabel26 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents tsbDennouPageRefresh As System.Windows.Forms.ToolStripButton
     Friend WithEvents SplitContainer13 As System.Windows.Forms.SplitContainer

@@ -18,8 +18,8 @@ Partial Class frmSeachAffiliate
         Me.cmbRakutenSearchSort = New System.Windows.Forms.ComboBox
         Me.lblRakutenProductImageSize = New System.Windows.Forms.Label
         Me.lblRakutenSearchSort = New System.Windows.Forms.Label
-        Me.cmbRakuteProductGenreld = New System.Windows.Forms.ComboBox
-        Me.lblRakuteProductGenreld = New System.Windows.Forms.Label
+        Me.cmbRakutenProductGenreId = New System.Windows.Forms.ComboBox
+        Me.lblRakutenProductGenreId = New System.Windows.Forms.Label
         Me.txtRakutenSearchKeyword = New System.Windows.Forms.TextBox
         Me.lblRakutenSearchKeyword = New System.Windows.Forms.Label
         Me.dgvRakutenSearchResultArea = New System.Windows.Forms.DataGridView
@@ -44,7 +44,7 @@ Partial Class frmSeachAffiliate
         Me.btnRakutenRankingSearchStart = New System.Windows.Forms.Button
         Me.cmbRakutenRankingAge = New System.Windows.Forms.ComboBox
         Me.Label36 = New System.Windows.Forms.Label
-        Me.cmbRakutenRankingProductGenreld = New System.Windows.Forms.ComboBox
+        Me.cmbRakutenRankingProductGenreId = New System.Windows.Forms.ComboBox
         Me.Label38 = New System.Windows.Forms.Label
         Me.cmbRakutenRankingProductImageSize = New System.Windows.Forms.ComboBox
         Me.Label34 = New System.Windows.Forms.Label
@@ -55,7 +55,7 @@ Partial Class frmSeachAffiliate
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.cmbAmazonLinkTag = New System.Windows.Forms.ComboBox
         Me.Label41 = New System.Windows.Forms.Label
-        Me.btnAmaznonSearchStart = New System.Windows.Forms.Button
+        Me.btnAmazonSearchStart = New System.Windows.Forms.Button
         Me.cmbAmazonSearchSort = New System.Windows.Forms.ComboBox
         Me.lblAmazonSearchSort = New System.Windows.Forms.Label
         Me.cmbAmazonSearchIndex = New System.Windows.Forms.ComboBox
@@ -64,7 +64,7 @@ Partial Class frmSeachAffiliate
         Me.lblAmazonProductCondition = New System.Windows.Forms.Label
         Me.txtAmazonSearchKeyword = New System.Windows.Forms.TextBox
         Me.lblAmazonSearchKeyword = New System.Windows.Forms.Label
-        Me.lblProductAmazonImageSize = New System.Windows.Forms.Label
+        Me.lblAmazonProductImageSize = New System.Windows.Forms.Label
         Me.dgvAmazonSearchResultArea = New System.Windows.Forms.DataGridView
         Me.ToolStrip3 = New System.Windows.Forms.ToolStrip
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
@@ -84,7 +84,7 @@ Partial Class frmSeachAffiliate
         Me.Label42 = New System.Windows.Forms.Label
         Me.cmbDennouSortMode = New System.Windows.Forms.ComboBox
         Me.Label33 = New System.Windows.Forms.Label
-        Me.btmDennouSearchStart = New System.Windows.Forms.Button
+        Me.btnDennouSearchStart = New System.Windows.Forms.Button
         Me.cmbDennouSort = New System.Windows.Forms.ComboBox
         Me.Label35 = New System.Windows.Forms.Label
         Me.txtDennouSearchKeyword = New System.Windows.Forms.TextBox
@@ -98,7 +98,7 @@ Partial Class frmSeachAffiliate
         Me.tsbDennouPageNext = New System.Windows.Forms.ToolStripButton
         Me.tstxtDennouPage1 = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStripLabel24 = New System.Windows.Forms.ToolStripLabel
-        Me.tstxtDennouPage2 = New System.Windows.Forms.ToolStripLabel
+        Me.tslDennouPage2 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripLabel26 = New System.Windows.Forms.ToolStripLabel
         Me.tsbDennouPageRefresh = New System.Windows.Forms.ToolStripButton
         Me.tabAffiliateAsp = New System.Windows.Forms.TabPage
@@ -408,8 +408,8 @@ Partial Class frmSeachAffiliate
         Me.GroupBox4.Controls.Add(Me.cmbRakutenSearchSort)
         Me.GroupBox4.Controls.Add(Me.lblRakutenProductImageSize)
         Me.GroupBox4.Controls.Add(Me.lblRakutenSearchSort)
-        Me.GroupBox4.Controls.Add(Me.cmbRakuteProductGenreld)
-        Me.GroupBox4.Controls.Add(Me.lblRakuteProductGenreld)
+        Me.GroupBox4.Controls.Add(Me.cmbRakutenProductGenreId)
+        Me.GroupBox4.Controls.Add(Me.lblRakutenProductGenreId)
         Me.GroupBox4.Controls.Add(Me.txtRakutenSearchKeyword)
         Me.GroupBox4.Controls.Add(Me.lblRakutenSearchKeyword)
         Me.GroupBox4.Location = New System.Drawing.Point(10, 9)
@@ -487,24 +487,24 @@ Partial Class frmSeachAffiliate
         Me.lblRakutenSearchSort.TabIndex = 6
         Me.lblRakutenSearchSort.Text = "表示順序"
         '
-        'cmbRakuteProductGenreld
+        'cmbRakutenProductGenreId
         '
-        Me.cmbRakuteProductGenreld.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbRakuteProductGenreld.FormattingEnabled = True
-        Me.cmbRakuteProductGenreld.Items.AddRange(New Object() {"", "CD・DVD・楽器", "インテリア・寝具", "おもちゃ・ホビー・ゲーム", "キッズ・ベビー・マタニティ", "キッチン・日用品雑貨・文具", "ジュエリー・腕時計", "スポーツ・アウトドア", "ダイエット・健康・介護", "ドリンク・お酒", "パソコン・周辺機器", "バッグ・小物・ブランド雑貨", "ファッション・アパレル・靴", "花・園芸・エクステリア", "ペット・ペットグッズ", "家電・AV・カメラ", "車・バイク", "食品・スイーツ", "美容・コスメ・香水", "本・雑誌・コミック", "旅行・出張・チケット", "不動産・住まい", "サービス", "デジタルコンテンツ", "車用品・バイク用品", "全商品"})
-        Me.cmbRakuteProductGenreld.Location = New System.Drawing.Point(221, 40)
-        Me.cmbRakuteProductGenreld.Name = "cmbRakuteProductGenreld"
-        Me.cmbRakuteProductGenreld.Size = New System.Drawing.Size(150, 20)
-        Me.cmbRakuteProductGenreld.TabIndex = 2
+        Me.cmbRakutenProductGenreId.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbRakutenProductGenreId.FormattingEnabled = True
+        Me.cmbRakutenProductGenreId.Items.AddRange(New Object() {"", "CD・DVD・楽器", "インテリア・寝具", "おもちゃ・ホビー・ゲーム", "キッズ・ベビー・マタニティ", "キッチン・日用品雑貨・文具", "ジュエリー・腕時計", "スポーツ・アウトドア", "ダイエット・健康・介護", "ドリンク・お酒", "パソコン・周辺機器", "バッグ・小物・ブランド雑貨", "ファッション・アパレル・靴", "花・園芸・エクステリア", "ペット・ペットグッズ", "家電・AV・カメラ", "車・バイク", "食品・スイーツ", "美容・コスメ・香水", "本・雑誌・コミック", "旅行・出張・チケット", "不動産・住まい", "サービス", "デジタルコンテンツ", "車用品・バイク用品", "全商品"})
+        Me.cmbRakutenProductGenreId.Location = New System.Drawing.Point(221, 40)
+        Me.cmbRakutenProductGenreId.Name = "cmbRakutenProductGenreId"
+        Me.cmbRakutenProductGenreId.Size = New System.Drawing.Size(150, 20)
+        Me.cmbRakutenProductGenreId.TabIndex = 2
         '
-        'lblRakuteProductGenreld
+        'lblRakutenProductGenreId
         '
-        Me.lblRakuteProductGenreld.AutoSize = True
-        Me.lblRakuteProductGenreld.Location = New System.Drawing.Point(220, 26)
-        Me.lblRakuteProductGenreld.Name = "lblRakuteProductGenreld"
-        Me.lblRakuteProductGenreld.Size = New System.Drawing.Size(66, 12)
-        Me.lblRakuteProductGenreld.TabIndex = 4
-        Me.lblRakuteProductGenreld.Text = "商品ジャンル"
+        Me.lblRakutenProductGenreId.AutoSize = True
+        Me.lblRakutenProductGenreId.Location = New System.Drawing.Point(220, 26)
+        Me.lblRakutenProductGenreId.Name = "lblRakutenProductGenreId"
+        Me.lblRakutenProductGenreId.Size = New System.Drawing.Size(66, 12)
+        Me.lblRakutenProductGenreId.TabIndex = 4
+        Me.lblRakutenProductGenreId.Text = "商品ジャンル"
         '
         'txtRakutenSearchKeyword
         '
@@ -656,7 +656,7 @@ Partial Class frmSeachAffiliate
         Me.GroupBox16.Controls.Add(Me.btnRakutenRankingSearchStart)
         Me.GroupBox16.Controls.Add(Me.cmbRakutenRankingAge)
         Me.GroupBox16.Controls.Add(Me.Label36)
-        Me.GroupBox16.Controls.Add(Me.cmbRakutenRankingProductGenreld)
+        Me.GroupBox16.Controls.Add(Me.cmbRakutenRankingProductGenreId)
         Me.GroupBox16.Controls.Add(Me.Label38)
         Me.GroupBox16.Location = New System.Drawing.Point(10, 9)
         Me.GroupBox16.Name = "GroupBox16"
@@ -731,15 +731,15 @@ Partial Class frmSeachAffiliate
         Me.Label36.TabIndex = 6
         Me.Label36.Text = "年代"
         '
-        'cmbRakutenRankingProductGenreld
+        'cmbRakutenRankingProductGenreId
         '
-        Me.cmbRakutenRankingProductGenreld.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbRakutenRankingProductGenreld.FormattingEnabled = True
-        Me.cmbRakutenRankingProductGenreld.Items.AddRange(New Object() {"", "CD・DVD・楽器", "インテリア・寝具", "おもちゃ・ホビー・ゲーム", "キッズ・ベビー・マタニティ", "キッチン・日用品雑貨・文具", "ジュエリー・腕時計", "スポーツ・アウトドア", "ダイエット・健康・介護", "パソコン・周辺機器", "バッグ・小物・ブランド雑貨", "ファッション・アパレル・靴", "花・園芸・エクステリア", "ペット・ペットグッズ", "家電・AV・カメラ", "車・バイク", "食品・スイーツ", "美容・コスメ・香水", "本・雑誌・コミック", "車用品・バイク用品", "全商品"})
-        Me.cmbRakutenRankingProductGenreld.Location = New System.Drawing.Point(19, 40)
-        Me.cmbRakutenRankingProductGenreld.Name = "cmbRakutenRankingProductGenreld"
-        Me.cmbRakutenRankingProductGenreld.Size = New System.Drawing.Size(179, 20)
-        Me.cmbRakutenRankingProductGenreld.TabIndex = 2
+        Me.cmbRakutenRankingProductGenreId.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbRakutenRankingProductGenreId.FormattingEnabled = True
+        Me.cmbRakutenRankingProductGenreId.Items.AddRange(New Object() {"", "CD・DVD・楽器", "インテリア・寝具", "おもちゃ・ホビー・ゲーム", "キッズ・ベビー・マタニティ", "キッチン・日用品雑貨・文具", "ジュエリー・腕時計", "スポーツ・アウトドア", "ダイエット・健康・介護", "パソコン・周辺機器", "バッグ・小物・ブランド雑貨", "ファッション・アパレル・靴", "花・園芸・エクステリア", "ペット・ペットグッズ", "家電・AV・カメラ", "車・バイク", "食品・スイーツ", "美容・コスメ・香水", "本・雑誌・コミック", "車用品・バイク用品", "全商品"})
+        Me.cmbRakutenRankingProductGenreId.Location = New System.Drawing.Point(19, 40)
+        Me.cmbRakutenRankingProductGenreId.Name = "cmbRakutenRankingProductGenreId"
+        Me.cmbRakutenRankingProductGenreId.Size = New System.Drawing.Size(179, 20)
+        Me.cmbRakutenRankingProductGenreId.TabIndex = 2
         '
         'Label38
         '
@@ -806,7 +806,7 @@ Partial Class frmSeachAffiliate
         '
         Me.SplitContainer2.Panel1.Controls.Add(Me.cmbAmazonProductImageSize)
         Me.SplitContainer2.Panel1.Controls.Add(Me.GroupBox2)
-        Me.SplitContainer2.Panel1.Controls.Add(Me.lblProductAmazonImageSize)
+        Me.SplitContainer2.Panel1.Controls.Add(Me.lblAmazonProductImageSize)
         '
         'SplitContainer2.Panel2
         '
@@ -831,7 +831,7 @@ Partial Class frmSeachAffiliate
         '
         Me.GroupBox2.Controls.Add(Me.cmbAmazonLinkTag)
         Me.GroupBox2.Controls.Add(Me.Label41)
-        Me.GroupBox2.Controls.Add(Me.btnAmaznonSearchStart)
+        Me.GroupBox2.Controls.Add(Me.btnAmazonSearchStart)
         Me.GroupBox2.Controls.Add(Me.cmbAmazonSearchSort)
         Me.GroupBox2.Controls.Add(Me.lblAmazonSearchSort)
         Me.GroupBox2.Controls.Add(Me.cmbAmazonSearchIndex)
@@ -866,14 +866,14 @@ Partial Class frmSeachAffiliate
         Me.Label41.TabIndex = 17
         Me.Label41.Text = "貼付リンクタグ"
         '
-        'btnAmaznonSearchStart
+        'btnAmazonSearchStart
         '
-        Me.btnAmaznonSearchStart.Location = New System.Drawing.Point(746, 38)
-        Me.btnAmaznonSearchStart.Name = "btnAmaznonSearchStart"
-        Me.btnAmaznonSearchStart.Size = New System.Drawing.Size(44, 23)
-        Me.btnAmaznonSearchStart.TabIndex = 6
-        Me.btnAmaznonSearchStart.Text = "検索"
-        Me.btnAmaznonSearchStart.UseVisualStyleBackColor = True
+        Me.btnAmazonSearchStart.Location = New System.Drawing.Point(746, 38)
+        Me.btnAmazonSearchStart.Name = "btnAmazonSearchStart"
+        Me.btnAmazonSearchStart.Size = New System.Drawing.Size(44, 23)
+        Me.btnAmazonSearchStart.TabIndex = 6
+        Me.btnAmazonSearchStart.Text = "検索"
+        Me.btnAmazonSearchStart.UseVisualStyleBackColor = True
         '
         'cmbAmazonSearchSort
         '
@@ -948,15 +948,15 @@ Partial Class frmSeachAffiliate
         Me.lblAmazonSearchKeyword.TabIndex = 0
         Me.lblAmazonSearchKeyword.Text = "検索キーワード"
         '
-        'lblProductAmazonImageSize
+        'lblAmazonProductImageSize
         '
-        Me.lblProductAmazonImageSize.AutoSize = True
-        Me.lblProductAmazonImageSize.Location = New System.Drawing.Point(809, 9)
-        Me.lblProductAmazonImageSize.Name = "lblProductAmazonImageSize"
-        Me.lblProductAmazonImageSize.Size = New System.Drawing.Size(95, 12)
-        Me.lblProductAmazonImageSize.TabIndex = 9
-        Me.lblProductAmazonImageSize.Text = "商品イメージサイズ"
-        Me.lblProductAmazonImageSize.Visible = False
+        Me.lblAmazonProductImageSize.AutoSize = True
+        Me.lblAmazonProductImageSize.Location = New System.Drawing.Point(809, 9)
+        Me.lblAmazonProductImageSize.Name = "lblAmazonProductImageSize"
+        Me.lblAmazonProductImageSize.Size = New System.Drawing.Size(95, 12)
+        Me.lblAmazonProductImageSize.TabIndex = 9
+        Me.lblAmazonProductImageSize.Text = "商品イメージサイズ"
+        Me.lblAmazonProductImageSize.Visible = False
         '
         'dgvAmazonSearchResultArea
         '
@@ -1088,7 +1088,7 @@ Partial Class frmSeachAffiliate
         Me.GroupBox15.Controls.Add(Me.Label42)
         Me.GroupBox15.Controls.Add(Me.cmbDennouSortMode)
         Me.GroupBox15.Controls.Add(Me.Label33)
-        Me.GroupBox15.Controls.Add(Me.btmDennouSearchStart)
+        Me.GroupBox15.Controls.Add(Me.btnDennouSearchStart)
         Me.GroupBox15.Controls.Add(Me.cmbDennouSort)
         Me.GroupBox15.Controls.Add(Me.Label35)
         Me.GroupBox15.Controls.Add(Me.txtDennouSearchKeyword)
@@ -1138,14 +1138,14 @@ Partial Class frmSeachAffiliate
         Me.Label33.TabIndex = 9
         Me.Label33.Text = "表示条件"
         '
-        'btmDennouSearchStart
+        'btnDennouSearchStart
         '
-        Me.btmDennouSearchStart.Location = New System.Drawing.Point(563, 38)
-        Me.btmDennouSearchStart.Name = "btmDennouSearchStart"
-        Me.btmDennouSearchStart.Size = New System.Drawing.Size(44, 23)
-        Me.btmDennouSearchStart.TabIndex = 6
-        Me.btmDennouSearchStart.Text = "検索"
-        Me.btmDennouSearchStart.UseVisualStyleBackColor = True
+        Me.btnDennouSearchStart.Location = New System.Drawing.Point(563, 38)
+        Me.btnDennouSearchStart.Name = "btnDennouSearchStart"
+        Me.btnDennouSearchStart.Size = New System.Drawing.Size(44, 23)
+        Me.btnDennouSearchStart.TabIndex = 6
+        Me.btnDennouSearchStart.Text = "検索"
+        Me.btnDennouSearchStart.UseVisualStyleBackColor = True
         '
         'cmbDennouSort
         '
@@ -1197,7 +1197,7 @@ Partial Class frmSeachAffiliate
         'ToolStrip10
         '
         Me.ToolStrip10.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip10.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel22, Me.tslDennouProductsCount, Me.ToolStripSeparator15, Me.tsbDennouPageBack, Me.tsbDennouPageNext, Me.tstxtDennouPage1, Me.ToolStripLabel24, Me.tstxtDennouPage2, Me.ToolStripLabel26, Me.tsbDennouPageRefresh})
+        Me.ToolStrip10.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel22, Me.tslDennouProductsCount, Me.ToolStripSeparator15, Me.tsbDennouPageBack, Me.tsbDennouPageNext, Me.tstxtDennouPage1, Me.ToolStripLabel24, Me.tslDennouPage2, Me.ToolStripLabel26, Me.tsbDennouPageRefresh})
         Me.ToolStrip10.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip10.Name = "ToolStrip10"
         Me.ToolStrip10.Size = New System.Drawing.Size(968, 25)
@@ -1254,11 +1254,11 @@ Partial Class frmSeachAffiliate
         Me.ToolStripLabel24.Size = New System.Drawing.Size(13, 22)
         Me.ToolStripLabel24.Text = "/"
         '
-        'tstxtDennouPage2
+        'tslDennouPage2
         '
-        Me.tstxtDennouPage2.Name = "tstxtDennouPage2"
-        Me.tstxtDennouPage2.Size = New System.Drawing.Size(15, 22)
-        Me.tstxtDennouPage2.Text = "1"
+        Me.tslDennouPage2.Name = "tslDennouPage2"
+        Me.tslDennouPage2.Size = New System.Drawing.Size(15, 22)
+        Me.tslDennouPage2.Text = "1"
         '
         'ToolStripLabel26
         '

@@ -74,62 +74,62 @@ Partial Public Class frmSeachAffiliate
 
             Dim url As String
             Dim xmlNamespace As System.Text.Encoding
-            Dim strGenreld As String
+            Dim strGenreId As String
             ' Maps the genre combo's label to the id sent as genreId; both 全商品 and any unlisted
             ' label send 0.
-            Select Case cmbRakuteProductGenreld.Text
+            Select Case cmbRakutenProductGenreId.Text
                 Case "CD・DVD・楽器"
-                    strGenreld = "101240"
+                    strGenreId = "101240"
                 Case "インテリア・寝具"
-                    strGenreld = "100804"
+                    strGenreId = "100804"
                 Case "おもちゃ・ホビー・ゲーム"
-                    strGenreld = "101164"
+                    strGenreId = "101164"
                 Case "キッズ・ベビー・マタニティ"
-                    strGenreld = "100533"
+                    strGenreId = "100533"
                 Case "キッチン・日用品雑貨・文具"
-                    strGenreld = "215783"
+                    strGenreId = "215783"
                 Case "ジュエリー・腕時計"
-                    strGenreld = "216129"
+                    strGenreId = "216129"
                 Case "スポーツ・アウトドア"
-                    strGenreld = "101070"
+                    strGenreId = "101070"
                 Case "ダイエット・健康・介護"
-                    strGenreld = "100938"
+                    strGenreId = "100938"
                 Case "ドリンク・お酒"
-                    strGenreld = "100316"
+                    strGenreId = "100316"
                 Case "パソコン・周辺機器"
-                    strGenreld = "100026"
+                    strGenreId = "100026"
                 Case "バッグ・小物・ブランド雑貨"
-                    strGenreld = "216131"
+                    strGenreId = "216131"
                 Case "ファッション・アパレル・靴"
-                    strGenreld = "100371"
+                    strGenreId = "100371"
                 Case "花・園芸・エクステリア"
-                    strGenreld = "100005"
+                    strGenreId = "100005"
                 Case "ペット・ペットグッズ"
-                    strGenreld = "101213"
+                    strGenreId = "101213"
                 Case "家電・AV・カメラ"
-                    strGenreld = "211742"
+                    strGenreId = "211742"
                 Case "車・バイク"
-                    strGenreld = "101114"
+                    strGenreId = "101114"
                 Case "食品・スイーツ"
-                    strGenreld = "100227"
+                    strGenreId = "100227"
                 Case "美容・コスメ・香水"
-                    strGenreld = "100939"
+                    strGenreId = "100939"
                 Case "本・雑誌・コミック"
-                    strGenreld = "200162"
+                    strGenreId = "200162"
                 Case "旅行・出張・チケット"
-                    strGenreld = "101381"
+                    strGenreId = "101381"
                 Case "不動産・住まい"
-                    strGenreld = "200163"
+                    strGenreId = "200163"
                 Case "サービス"
-                    strGenreld = "101438"
+                    strGenreId = "101438"
                 Case "デジタルコンテンツ"
-                    strGenreld = "402853"
+                    strGenreId = "402853"
                 Case "車用品・バイク用品"
-                    strGenreld = "503190"
+                    strGenreId = "503190"
                 Case "全商品"
-                    strGenreld = "0"
+                    strGenreId = "0"
                 Case Else
-                    strGenreld = "0"
+                    strGenreId = "0"
             End Select
             Dim strSort As String
             ' Maps the sort label to the sort parameter, where a leading + means lowest first and
@@ -170,7 +170,7 @@ Partial Public Class frmSeachAffiliate
             url = url + "&imageFlag=1"
             url = url + "&availability=1"
             url = url + "&carrier=1"
-            url = url + "&genreId=" + strGenreld
+            url = url + "&genreId=" + strGenreId
             url = url + "&sort=" + strSort
             ' The page box text goes in unchanged, so the value that passed the range check above
             ' is the one sent.

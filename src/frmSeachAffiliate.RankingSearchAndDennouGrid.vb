@@ -51,7 +51,7 @@ Partial Public Class frmSeachAffiliate
                     Exit Sub
                 End If
                 '商品ジャンルと年代、性別を同時に設定できない
-                If pb_bolChkNull(cmbRakutenRankingProductGenreld.Text) = False Then
+                If pb_bolChkNull(cmbRakutenRankingProductGenreId.Text) = False Then
                     ' A genre excludes age and gender, but age and gender may be combined. For
                     ' example, "10代" with "女性" passes, while "本・雑誌・コミック" with "20代" stops here. An
                     ' exception inside these checks is swallowed and the request continues.
@@ -85,7 +85,7 @@ Partial Public Class frmSeachAffiliate
             str_smallImageUrl = "smallImageUrl"
 
             '商品ジャンル
-            Select Case cmbRakutenRankingProductGenreld.Text
+            Select Case cmbRakutenRankingProductGenreId.Text
                 ' Each display label maps to a genre code sent as genreId. "全商品", an unknown label
                 ' or an empty combo all give an empty code, which later drops the parameter
                 ' entirely.

@@ -22,7 +22,7 @@ Partial Public Class frmSeachAffiliate
     ''' </summary>
     Friend WithEvents cmbRakutenRankingAge As System.Windows.Forms.ComboBox
     Friend WithEvents Label36 As System.Windows.Forms.Label
-    Friend WithEvents cmbRakutenRankingProductGenreld As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRakutenRankingProductGenreId As System.Windows.Forms.ComboBox
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents dgvRakutenRankingSearchResultArea As System.Windows.Forms.DataGridView
     Friend WithEvents cmbRakutenRankingSex As System.Windows.Forms.ComboBox

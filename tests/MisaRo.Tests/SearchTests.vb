@@ -57,7 +57,7 @@ Public Class SearchTests
         search.txtAmazonSearchKeyword.Text = "スマホケース"
         search.cmbAmazonSearchSort.Text = "価格の安い順番"
         search.cmbAmazonSearchIndex.Text = "エレクトロニクス"
-        search.btnAmaznonSearchStart.PerformClick()
+        search.btnAmazonSearchStart.PerformClick()
         Dim grid = search.dgvAmazonSearchResultArea
         Assert.Equal("8", search.tslAmazonProductsCount.Text)
         Assert.Equal(8, grid.RowCount)
@@ -69,7 +69,7 @@ Public Class SearchTests
         Assert.IsAssignableFrom(Of Drawing.Image)(grid(1, 0).Value)
 
         search.cmbAmazonSearchIndex.Text = "全て"
-        search.btnAmaznonSearchStart.PerformClick()
+        search.btnAmazonSearchStart.PerformClick()
         Assert.Equal("2", search.tslAmazonPage2.Text)
         search.tsbAmazonPageNext.PerformClick()
         Assert.Equal(1, grid.RowCount)
@@ -91,7 +91,7 @@ Public Class SearchTests
 
         ' An item with no image shows none, not the image of the item before it.
         search.txtAmazonSearchKeyword.Text = "ノート"
-        search.btnAmaznonSearchStart.PerformClick()
+        search.btnAmazonSearchStart.PerformClick()
         Assert.Equal({"レターノート 8.5""x11""", "ノート 無地"}, Column(grid, 2))
         Assert.IsAssignableFrom(Of Drawing.Image)(grid(1, 0).Value)
         Assert.Null(grid(1, 1).Value)
@@ -110,7 +110,7 @@ Public Class SearchTests
     Public Sub RakutenGivesRowsForTheKeywordInItsGenreAndPastesTheTag()
         SaveIds()
         search.txtRakutenSearchKeyword.Text = "スマホケース"
-        search.cmbRakuteProductGenreld.Text = "おもちゃ・ホビー・ゲーム"
+        search.cmbRakutenProductGenreId.Text = "おもちゃ・ホビー・ゲーム"
         search.btnRakutenSearchStart.PerformClick()
         Dim grid = search.dgvRakutenSearchResultArea
         Assert.Equal({"スマホケース キャラクター"}, Column(grid, 2))
@@ -137,7 +137,7 @@ Public Class SearchTests
 
         ' A title with quotes goes into the tag HTML-encoded.
         search.cmbRakutenRankingSex.Text = ""
-        search.cmbRakutenRankingProductGenreld.Text = "キッチン・日用品雑貨・文具"
+        search.cmbRakutenRankingProductGenreId.Text = "キッチン・日用品雑貨・文具"
         search.btnRakutenRankingSearchStart.PerformClick()
         Assert.Equal("レターノート 8.5""x11""", grid(3, 0).Value)
         Assert.Contains(" alt=""レターノート 8.5&quot;x11&quot;"" ", CStr(grid(8, 0).Value))
@@ -151,7 +151,7 @@ Public Class SearchTests
         search.txtDennouSearchKeyword.Text = "スマホケース 手帳型"
         search.cmbDennouSortMode.Text = "価格順"
         search.cmbDennouSort.Text = "降順"
-        search.btmDennouSearchStart.PerformClick()
+        search.btnDennouSearchStart.PerformClick()
         Dim grid = search.dgvDennouSearchResultArea
         Assert.Equal({"スマホケース 手帳型 ピンク", "スマホケース 手帳型 ブラック"}, Column(grid, 2))
         Assert.Equal("2", search.tslDennouProductsCount.Text)
@@ -162,11 +162,11 @@ Public Class SearchTests
 
         ' A new search after paging starts again at page 1.
         search.txtDennouSearchKeyword.Text = "widget"
-        search.btmDennouSearchStart.PerformClick()
+        search.btnDennouSearchStart.PerformClick()
         search.tsbDennouPageNext.PerformClick()
         Assert.Equal(5, grid.RowCount)
         search.txtDennouSearchKeyword.Text = "widget W1"
-        search.btmDennouSearchStart.PerformClick()
+        search.btnDennouSearchStart.PerformClick()
         Assert.Equal("1", search.tstxtDennouPage1.Text)
         Assert.Equal(10, grid.RowCount)
     End Sub
@@ -183,23 +183,23 @@ Public Class SearchTests
                              Return ModalDriver.Run(Sub() button.PerformClick())
                          End Function
 
-        Assert.Equal({"AmazonトラッキングIDが設定されていないため" & vbCrLf & "商品情報を取得することができません。"}, searchWith(search.btnAmaznonSearchStart))
+        Assert.Equal({"AmazonトラッキングIDが設定されていないため" & vbCrLf & "商品情報を取得することができません。"}, searchWith(search.btnAmazonSearchStart))
         Assert.Equal({"楽天デベロッパーIDが設定されていないため" & vbCrLf & "商品情報を取得することができません。"}, searchWith(search.btnRakutenSearchStart))
-        Assert.Equal({"電脳卸アクセスコードが設定されていないため" & vbCrLf & "商品情報を取得することができません。"}, searchWith(search.btmDennouSearchStart))
+        Assert.Equal({"電脳卸アクセスコードが設定されていないため" & vbCrLf & "商品情報を取得することができません。"}, searchWith(search.btnDennouSearchStart))
 
         SaveIds()
-        Assert.Equal({"検索キーワードを入力してください。"}, searchWith(search.btnAmaznonSearchStart))
+        Assert.Equal({"検索キーワードを入力してください。"}, searchWith(search.btnAmazonSearchStart))
         Assert.Equal({"検索キーワードを入力してください。"}, searchWith(search.btnRakutenSearchStart))
-        Assert.Equal({"検索キーワードを入力してください。"}, searchWith(search.btmDennouSearchStart))
+        Assert.Equal({"検索キーワードを入力してください。"}, searchWith(search.btnDennouSearchStart))
 
         search.txtAmazonSearchKeyword.Text = "存在しない商品"
         search.txtRakutenSearchKeyword.Text = "存在しない商品"
         search.txtDennouSearchKeyword.Text = "存在しない商品"
         Dim noHit = {"検索キーワードに該当する結果がありませんでした。"}
-        Assert.Equal(noHit, searchWith(search.btnAmaznonSearchStart))
+        Assert.Equal(noHit, searchWith(search.btnAmazonSearchStart))
         Assert.Equal(noHit, searchWith(search.btnRakutenSearchStart))
-        Assert.Equal(noHit, searchWith(search.btmDennouSearchStart))
-        search.cmbRakutenRankingProductGenreld.Text = "車・バイク"
+        Assert.Equal(noHit, searchWith(search.btnDennouSearchStart))
+        search.cmbRakutenRankingProductGenreId.Text = "車・バイク"
         Assert.Equal(noHit, searchWith(search.btnRakutenRankingSearchStart))
     End Sub
 
