@@ -25,16 +25,16 @@ Partial Class frmHelp
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHelp))
     Me.GroupBox1 = New System.Windows.Forms.GroupBox
     Me.btnShowMovieStep2 = New System.Windows.Forms.Button
-    Me.btnShowSiteList = New System.Windows.Forms.Button
+    Me.btnShowSeachAffiliate = New System.Windows.Forms.Button
     Me.Label1 = New System.Windows.Forms.Label
     Me.GroupBox2 = New System.Windows.Forms.GroupBox
     Me.btnShowMovieStep1 = New System.Windows.Forms.Button
-    Me.btnShowEditer2 = New System.Windows.Forms.Button
+    Me.btnLoadTemplateToEditer = New System.Windows.Forms.Button
     Me.btnShowEditer = New System.Windows.Forms.Button
     Me.Label2 = New System.Windows.Forms.Label
     Me.GroupBox4 = New System.Windows.Forms.GroupBox
     Me.btnShowMovieStep3 = New System.Windows.Forms.Button
-    Me.btnShowSiteList2 = New System.Windows.Forms.Button
+    Me.btnShowMakeLoginInfo = New System.Windows.Forms.Button
     Me.Label5 = New System.Windows.Forms.Label
     Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
     Me.GroupBox1.SuspendLayout()
@@ -45,7 +45,7 @@ Partial Class frmHelp
     'GroupBox1
     '
     Me.GroupBox1.Controls.Add(Me.btnShowMovieStep2)
-    Me.GroupBox1.Controls.Add(Me.btnShowSiteList)
+    Me.GroupBox1.Controls.Add(Me.btnShowSeachAffiliate)
     Me.GroupBox1.Controls.Add(Me.Label1)
     Me.GroupBox1.Location = New System.Drawing.Point(12, 169)
     Me.GroupBox1.Name = "GroupBox1"
@@ -63,14 +63,14 @@ Partial Class frmHelp
     Me.btnShowMovieStep2.Text = "ステップ2を動画で確認"
     Me.btnShowMovieStep2.UseVisualStyleBackColor = True
     '
-    'btnShowSiteList
+    'btnShowSeachAffiliate
     '
-    Me.btnShowSiteList.Location = New System.Drawing.Point(197, 80)
-    Me.btnShowSiteList.Name = "btnShowSiteList"
-    Me.btnShowSiteList.Size = New System.Drawing.Size(274, 23)
-    Me.btnShowSiteList.TabIndex = 6
-    Me.btnShowSiteList.Text = "「アフィリエイト商品検索」を表示"
-    Me.btnShowSiteList.UseVisualStyleBackColor = True
+    Me.btnShowSeachAffiliate.Location = New System.Drawing.Point(197, 80)
+    Me.btnShowSeachAffiliate.Name = "btnShowSeachAffiliate"
+    Me.btnShowSeachAffiliate.Size = New System.Drawing.Size(274, 23)
+    Me.btnShowSeachAffiliate.TabIndex = 6
+    Me.btnShowSeachAffiliate.Text = "「アフィリエイト商品検索」を表示"
+    Me.btnShowSeachAffiliate.UseVisualStyleBackColor = True
     '
     'Label1
     '
@@ -84,7 +84,7 @@ Partial Class frmHelp
     'GroupBox2
     '
     Me.GroupBox2.Controls.Add(Me.btnShowMovieStep1)
-    Me.GroupBox2.Controls.Add(Me.btnShowEditer2)
+    Me.GroupBox2.Controls.Add(Me.btnLoadTemplateToEditer)
     Me.GroupBox2.Controls.Add(Me.btnShowEditer)
     Me.GroupBox2.Controls.Add(Me.Label2)
     Me.GroupBox2.Location = New System.Drawing.Point(12, 12)
@@ -103,14 +103,14 @@ Partial Class frmHelp
     Me.btnShowMovieStep1.Text = "ステップ１を動画で確認"
     Me.btnShowMovieStep1.UseVisualStyleBackColor = True
     '
-    'btnShowEditer2
+    'btnLoadTemplateToEditer
     '
-    Me.btnShowEditer2.Location = New System.Drawing.Point(197, 107)
-    Me.btnShowEditer2.Name = "btnShowEditer2"
-    Me.btnShowEditer2.Size = New System.Drawing.Size(274, 23)
-    Me.btnShowEditer2.TabIndex = 3
-    Me.btnShowEditer2.Text = "テンプレートを読み込んでから「エディタ」を表示"
-    Me.btnShowEditer2.UseVisualStyleBackColor = True
+    Me.btnLoadTemplateToEditer.Location = New System.Drawing.Point(197, 107)
+    Me.btnLoadTemplateToEditer.Name = "btnLoadTemplateToEditer"
+    Me.btnLoadTemplateToEditer.Size = New System.Drawing.Size(274, 23)
+    Me.btnLoadTemplateToEditer.TabIndex = 3
+    Me.btnLoadTemplateToEditer.Text = "テンプレートを読み込んでから「エディタ」を表示"
+    Me.btnLoadTemplateToEditer.UseVisualStyleBackColor = True
     '
     'btnShowEditer
     '
@@ -133,7 +133,7 @@ Partial Class frmHelp
     'GroupBox4
     '
     Me.GroupBox4.Controls.Add(Me.btnShowMovieStep3)
-    Me.GroupBox4.Controls.Add(Me.btnShowSiteList2)
+    Me.GroupBox4.Controls.Add(Me.btnShowMakeLoginInfo)
     Me.GroupBox4.Controls.Add(Me.Label5)
     Me.GroupBox4.Location = New System.Drawing.Point(14, 299)
     Me.GroupBox4.Name = "GroupBox4"
@@ -151,14 +151,14 @@ Partial Class frmHelp
     Me.btnShowMovieStep3.Text = "ステップ3を動画で確認"
     Me.btnShowMovieStep3.UseVisualStyleBackColor = True
     '
-    'btnShowSiteList2
+    'btnShowMakeLoginInfo
     '
-    Me.btnShowSiteList2.Location = New System.Drawing.Point(195, 80)
-    Me.btnShowSiteList2.Name = "btnShowSiteList2"
-    Me.btnShowSiteList2.Size = New System.Drawing.Size(274, 23)
-    Me.btnShowSiteList2.TabIndex = 9
-    Me.btnShowSiteList2.Text = "「KHPログイン情報自動作成」を表示"
-    Me.btnShowSiteList2.UseVisualStyleBackColor = True
+    Me.btnShowMakeLoginInfo.Location = New System.Drawing.Point(195, 80)
+    Me.btnShowMakeLoginInfo.Name = "btnShowMakeLoginInfo"
+    Me.btnShowMakeLoginInfo.Size = New System.Drawing.Size(274, 23)
+    Me.btnShowMakeLoginInfo.TabIndex = 9
+    Me.btnShowMakeLoginInfo.Text = "「KHPログイン情報自動作成」を表示"
+    Me.btnShowMakeLoginInfo.UseVisualStyleBackColor = True
     '
     'Label5
     '
@@ -202,15 +202,15 @@ Partial Class frmHelp
 
   End Sub
   Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-  Friend WithEvents btnShowSiteList As System.Windows.Forms.Button
+  Friend WithEvents btnShowSeachAffiliate As System.Windows.Forms.Button
   Friend WithEvents Label1 As System.Windows.Forms.Label
   Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
   Friend WithEvents btnShowEditer As System.Windows.Forms.Button
   Friend WithEvents Label2 As System.Windows.Forms.Label
   Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
   Friend WithEvents Label5 As System.Windows.Forms.Label
-  Friend WithEvents btnShowEditer2 As System.Windows.Forms.Button
-  Friend WithEvents btnShowSiteList2 As System.Windows.Forms.Button
+  Friend WithEvents btnLoadTemplateToEditer As System.Windows.Forms.Button
+  Friend WithEvents btnShowMakeLoginInfo As System.Windows.Forms.Button
   Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
   Friend WithEvents btnShowMovieStep1 As System.Windows.Forms.Button
   Friend WithEvents btnShowMovieStep2 As System.Windows.Forms.Button

@@ -87,11 +87,11 @@ Public Class frmHelp
   '■ 画面遷移
   '----------------------------------------------
 
-  Private Sub btnShowSiteList_Click( _
+  Private Sub btnShowSeachAffiliate_Click( _
       ByVal sender As System.Object, _
       ByVal e As System.EventArgs) _
     Handles _
-      btnShowSiteList.Click
+      btnShowSeachAffiliate.Click
 
     Try
       ' Uses one shared instance. If it is hidden it is shown, otherwise the existing window is
@@ -109,11 +109,11 @@ Public Class frmHelp
 
   End Sub
 
-  Private Sub btnShowSiteList2_Click( _
+  Private Sub btnShowMakeLoginInfo_Click( _
       ByVal sender As System.Object, _
       ByVal e As System.EventArgs) _
     Handles _
-      btnShowSiteList2.Click
+      btnShowMakeLoginInfo.Click
 
     ' Only the selected tab of frmMain changes. frmMain itself is not activated by this call.
     Try
@@ -147,11 +147,11 @@ Public Class frmHelp
   ''' Optionally loads a template into both rtbHtmlTag and the editor, then switches to the editor
   ''' tab. Cancelling the dialog still switches tabs, while a load error exits before the switch.
   ''' </summary>
-  Private Sub btnShowEditer2_Click( _
+  Private Sub btnLoadTemplateToEditer_Click( _
       ByVal sender As System.Object, _
       ByVal e As System.EventArgs) _
     Handles _
-      btnShowEditer2.Click
+      btnLoadTemplateToEditer.Click
 
     Dim OpenFileDialog1 As New OpenFileDialog
 

@@ -44,7 +44,7 @@ Partial Class frmRankingSite
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtRankingId = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.lblBlogId = New System.Windows.Forms.Label
+        Me.lblRankingId = New System.Windows.Forms.Label
         Me.btnClose = New System.Windows.Forms.Button
         Me.btnExcute = New System.Windows.Forms.Button
         Me.GroupBox1.SuspendLayout()
@@ -72,7 +72,7 @@ Partial Class frmRankingSite
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.txtRankingId)
         Me.GroupBox1.Controls.Add(Me.Label3)
-        Me.GroupBox1.Controls.Add(Me.lblBlogId)
+        Me.GroupBox1.Controls.Add(Me.lblRankingId)
         Me.GroupBox1.Location = New System.Drawing.Point(18, 18)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(382, 377)
@@ -267,14 +267,14 @@ Partial Class frmRankingSite
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "(※必須 半角8文字まで)"
         '
-        'lblBlogId
+        'lblRankingId
         '
-        Me.lblBlogId.AutoSize = True
-        Me.lblBlogId.Location = New System.Drawing.Point(19, 27)
-        Me.lblBlogId.Name = "lblBlogId"
-        Me.lblBlogId.Size = New System.Drawing.Size(61, 12)
-        Me.lblBlogId.TabIndex = 1
-        Me.lblBlogId.Text = "ランキングID"
+        Me.lblRankingId.AutoSize = True
+        Me.lblRankingId.Location = New System.Drawing.Point(19, 27)
+        Me.lblRankingId.Name = "lblRankingId"
+        Me.lblRankingId.Size = New System.Drawing.Size(61, 12)
+        Me.lblRankingId.TabIndex = 1
+        Me.lblRankingId.Text = "ランキングID"
         '
         'btnClose
         '
@@ -317,7 +317,7 @@ Partial Class frmRankingSite
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents txtRankingId As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents lblBlogId As System.Windows.Forms.Label
+    Friend WithEvents lblRankingId As System.Windows.Forms.Label
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnExcute As System.Windows.Forms.Button
     Friend WithEvents txtPw As System.Windows.Forms.TextBox

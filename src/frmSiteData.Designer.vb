@@ -34,13 +34,13 @@ Partial Class frmSiteData
         Me.Label6 = New System.Windows.Forms.Label
         Me.txtLoginPw = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
-        Me.lblBlogPw = New System.Windows.Forms.Label
+        Me.lblLoginPw = New System.Windows.Forms.Label
         Me.txtLoginId = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.lblBlogId = New System.Windows.Forms.Label
+        Me.lblLoginId = New System.Windows.Forms.Label
         Me.txtSiteTitle = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
-        Me.lblBlogName = New System.Windows.Forms.Label
+        Me.lblSiteTitle = New System.Windows.Forms.Label
         Me.btnClose = New System.Windows.Forms.Button
         Me.btnExcute = New System.Windows.Forms.Button
         Me.btnShowImageFile = New System.Windows.Forms.Button
@@ -64,13 +64,13 @@ Partial Class frmSiteData
         Me.GroupBox1.Controls.Add(Me.Label6)
         Me.GroupBox1.Controls.Add(Me.txtLoginPw)
         Me.GroupBox1.Controls.Add(Me.Label4)
-        Me.GroupBox1.Controls.Add(Me.lblBlogPw)
+        Me.GroupBox1.Controls.Add(Me.lblLoginPw)
         Me.GroupBox1.Controls.Add(Me.txtLoginId)
         Me.GroupBox1.Controls.Add(Me.Label3)
-        Me.GroupBox1.Controls.Add(Me.lblBlogId)
+        Me.GroupBox1.Controls.Add(Me.lblLoginId)
         Me.GroupBox1.Controls.Add(Me.txtSiteTitle)
         Me.GroupBox1.Controls.Add(Me.Label2)
-        Me.GroupBox1.Controls.Add(Me.lblBlogName)
+        Me.GroupBox1.Controls.Add(Me.lblSiteTitle)
         Me.GroupBox1.Location = New System.Drawing.Point(9, 12)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(382, 365)
@@ -170,14 +170,14 @@ Partial Class frmSiteData
         Me.Label4.TabIndex = 8
         Me.Label4.Text = "(※必須)"
         '
-        'lblBlogPw
+        'lblLoginPw
         '
-        Me.lblBlogPw.AutoSize = True
-        Me.lblBlogPw.Location = New System.Drawing.Point(19, 120)
-        Me.lblBlogPw.Name = "lblBlogPw"
-        Me.lblBlogPw.Size = New System.Drawing.Size(52, 12)
-        Me.lblBlogPw.TabIndex = 7
-        Me.lblBlogPw.Text = "パスワード"
+        Me.lblLoginPw.AutoSize = True
+        Me.lblLoginPw.Location = New System.Drawing.Point(19, 120)
+        Me.lblLoginPw.Name = "lblLoginPw"
+        Me.lblLoginPw.Size = New System.Drawing.Size(52, 12)
+        Me.lblLoginPw.TabIndex = 7
+        Me.lblLoginPw.Text = "パスワード"
         '
         'txtLoginId
         '
@@ -197,14 +197,14 @@ Partial Class frmSiteData
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "(※必須)"
         '
-        'lblBlogId
+        'lblLoginId
         '
-        Me.lblBlogId.AutoSize = True
-        Me.lblBlogId.Location = New System.Drawing.Point(19, 75)
-        Me.lblBlogId.Name = "lblBlogId"
-        Me.lblBlogId.Size = New System.Drawing.Size(52, 12)
-        Me.lblBlogId.TabIndex = 4
-        Me.lblBlogId.Text = "ログインID"
+        Me.lblLoginId.AutoSize = True
+        Me.lblLoginId.Location = New System.Drawing.Point(19, 75)
+        Me.lblLoginId.Name = "lblLoginId"
+        Me.lblLoginId.Size = New System.Drawing.Size(52, 12)
+        Me.lblLoginId.TabIndex = 4
+        Me.lblLoginId.Text = "ログインID"
         '
         'txtSiteTitle
         '
@@ -224,14 +224,14 @@ Partial Class frmSiteData
         Me.Label2.TabIndex = 11
         Me.Label2.Text = "(※必須)"
         '
-        'lblBlogName
+        'lblSiteTitle
         '
-        Me.lblBlogName.AutoSize = True
-        Me.lblBlogName.Location = New System.Drawing.Point(19, 168)
-        Me.lblBlogName.Name = "lblBlogName"
-        Me.lblBlogName.Size = New System.Drawing.Size(67, 12)
-        Me.lblBlogName.TabIndex = 10
-        Me.lblBlogName.Text = "サイトタイトル"
+        Me.lblSiteTitle.AutoSize = True
+        Me.lblSiteTitle.Location = New System.Drawing.Point(19, 168)
+        Me.lblSiteTitle.Name = "lblSiteTitle"
+        Me.lblSiteTitle.Size = New System.Drawing.Size(67, 12)
+        Me.lblSiteTitle.TabIndex = 10
+        Me.lblSiteTitle.Text = "サイトタイトル"
         '
         'btnClose
         '
@@ -300,15 +300,15 @@ Partial Class frmSiteData
 
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents lblBlogName As System.Windows.Forms.Label
+    Friend WithEvents lblSiteTitle As System.Windows.Forms.Label
     Friend WithEvents txtSiteTitle As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtLoginId As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents lblBlogId As System.Windows.Forms.Label
+    Friend WithEvents lblLoginId As System.Windows.Forms.Label
     Friend WithEvents txtLoginPw As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents lblBlogPw As System.Windows.Forms.Label
+    Friend WithEvents lblLoginPw As System.Windows.Forms.Label
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnExcute As System.Windows.Forms.Button
     Friend WithEvents cmbSiteService As System.Windows.Forms.ComboBox

@@ -182,7 +182,7 @@ Public Class MainWindowTests
         ModalDriver.Run(Sub() main.tsmiManual.PerformClick(),
             Sub(f)
                 If TypeOf f Is frmHelp Then
-                    CType(f, frmHelp).btnShowEditer2.PerformClick()
+                    CType(f, frmHelp).btnLoadTemplateToEditer.PerformClick()
                 Else
                     AnswerFileDialog(f, file)
                 End If
@@ -201,11 +201,11 @@ Public Class MainWindowTests
         ModalDriver.Run(Sub() main.tsmiManual.PerformClick(),
             Sub(f)
                 Dim help = CType(f, frmHelp)
-                help.btnShowSiteList2.PerformClick()
+                help.btnShowMakeLoginInfo.PerformClick()
                 tabs.Add(main.TabControl1.SelectedTab)
                 help.btnShowEditer.PerformClick()
                 tabs.Add(main.TabControl1.SelectedTab)
-                help.btnShowSiteList.PerformClick()
+                help.btnShowSeachAffiliate.PerformClick()
             End Sub)
         Assert.Equal({main.tabMakeLoginInfo, main.tabEditer}, tabs)
         Assert.True(Global.MisaRo.My.MyProject.Forms.frmSeachAffiliate.Visible)
