@@ -24,7 +24,7 @@ Public Class frmMain
         Call pr_AddBlankRow(dgvMakeLoginInfo, Nothing)
 
         ' 待機時間の読み込み
-        Call pb_strReadWaitTimeOutXmlData()
+        Call pb_ReadWaitTimeOutXmlData()
 
     End Sub
 

@@ -8,12 +8,12 @@ Public Class frmPasteRankingTag
 
     Private Sub frmPasteRankingTag_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim clmBtnCancel As DataGridViewButtonColumn = New DataGridViewButtonColumn()
-            clmBtnCancel.Name = "貼付"
-            clmBtnCancel.Width = 50
-            clmBtnCancel.UseColumnTextForButtonValue = True
-            clmBtnCancel.Text = "貼付"
-            dgvRankingTag.Columns.Add(clmBtnCancel)
+            Dim clmBtnPaste As DataGridViewButtonColumn = New DataGridViewButtonColumn()
+            clmBtnPaste.Name = "貼付"
+            clmBtnPaste.Width = 50
+            clmBtnPaste.UseColumnTextForButtonValue = True
+            clmBtnPaste.Text = "貼付"
+            dgvRankingTag.Columns.Add(clmBtnPaste)
         Catch ex As Exception
 
         End Try

@@ -21,8 +21,8 @@ Partial Public Class frmSeachAffiliate
         Try : pr_ProcessWaitAutoLogin() : Catch ex As Exception : End Try
         Try
 
-            Dim MyElements3 As HtmlElementCollection = wbAffiliate.Document.GetElementsByTagName("input")
-            For Each MyElement3 As HtmlElement In MyElements3
+            Dim MyFieldElements As HtmlElementCollection = wbAffiliate.Document.GetElementsByTagName("input")
+            For Each MyFieldElement As HtmlElement In MyFieldElements
                 ' Pumping messages for each element keeps the window painting while the loop runs
                 ' on the UI thread.
                 Application.DoEvents()
@@ -30,11 +30,11 @@ Partial Public Class frmSeachAffiliate
 
                 ' Names must match exactly; if the page renames a field, that value is left blank
                 ' but the login button is still clicked.
-                If MyElement3.GetAttribute("name") = "pds[id_txt]" Then
-                    MyElement3.SetAttribute("value", pb_strInfotopLoginID)
+                If MyFieldElement.GetAttribute("name") = "pds[id_txt]" Then
+                    MyFieldElement.SetAttribute("value", pb_strInfotopLoginID)
                 End If
-                If MyElement3.GetAttribute("name") = "pds[pw_txt]" Then
-                    MyElement3.SetAttribute("value", pb_strInfotopLoginPW)
+                If MyFieldElement.GetAttribute("name") = "pds[pw_txt]" Then
+                    MyFieldElement.SetAttribute("value", pb_strInfotopLoginPW)
                 End If
             Next
 
@@ -62,16 +62,16 @@ Partial Public Class frmSeachAffiliate
         Try : pr_ProcessWaitAutoLogin() : Catch ex As Exception : End Try
         Try
 
-            Dim MyElements3 As HtmlElementCollection = wbAffiliate.Document.GetElementsByTagName("input")
-            For Each MyElement3 As HtmlElement In MyElements3
+            Dim MyFieldElements As HtmlElementCollection = wbAffiliate.Document.GetElementsByTagName("input")
+            For Each MyFieldElement As HtmlElement In MyFieldElements
                 Application.DoEvents()
                 Thread.Sleep(1)
 
-                If MyElement3.GetAttribute("name") = "login_id" Then
-                    MyElement3.SetAttribute("value", pb_strLmoLoginID)
+                If MyFieldElement.GetAttribute("name") = "login_id" Then
+                    MyFieldElement.SetAttribute("value", pb_strLmoLoginID)
                 End If
-                If MyElement3.GetAttribute("name") = "password" Then
-                    MyElement3.SetAttribute("value", pb_strLmoLoginPW)
+                If MyFieldElement.GetAttribute("name") = "password" Then
+                    MyFieldElement.SetAttribute("value", pb_strLmoLoginPW)
                 End If
             Next
 
@@ -98,16 +98,16 @@ Partial Public Class frmSeachAffiliate
         Try : pr_ProcessWaitAutoLogin() : Catch ex As Exception : End Try
         Try
 
-            Dim MyElements3 As HtmlElementCollection = wbAffiliate.Document.GetElementsByTagName("input")
-            For Each MyElement3 As HtmlElement In MyElements3
+            Dim MyFieldElements As HtmlElementCollection = wbAffiliate.Document.GetElementsByTagName("input")
+            For Each MyFieldElement As HtmlElement In MyFieldElements
                 Application.DoEvents()
                 Thread.Sleep(1)
 
-                If MyElement3.GetAttribute("name") = "username" Then
-                    MyElement3.SetAttribute("value", pb_strTakaraBuneLoginID)
+                If MyFieldElement.GetAttribute("name") = "username" Then
+                    MyFieldElement.SetAttribute("value", pb_strTakaraBuneLoginID)
                 End If
-                If MyElement3.GetAttribute("name") = "password" Then
-                    MyElement3.SetAttribute("value", pb_strTakaraBuneLoginPW)
+                If MyFieldElement.GetAttribute("name") = "password" Then
+                    MyFieldElement.SetAttribute("value", pb_strTakaraBuneLoginPW)
                 End If
             Next
 

@@ -19,7 +19,7 @@ Partial Public Class frmSeachAffiliate
 
             ' Runs last in the sequence, so it runs only if all four column builders complete
             ' without throwing.
-            Call pb_strReadAffiliateIdListXmlData()
+            Call pb_ReadAffiliateIdListXmlData()
 
         Catch ex As Exception
 
@@ -117,7 +117,7 @@ Partial Public Class frmSeachAffiliate
         Try
 
             ' ShowDialog opens the form's default instance modally and blocks this window until
-            ' the dialog closes. This handler does not call pb_strReadAffiliateIdListXmlData again
+            ' the dialog closes. This handler does not call pb_ReadAffiliateIdListXmlData again
             ' afterwards.
             frmAffiliateIdList.ShowDialog()
 

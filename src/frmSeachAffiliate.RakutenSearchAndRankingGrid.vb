@@ -73,7 +73,7 @@ Partial Public Class frmSeachAffiliate
             Dim image As String = "smallImageUrl"
 
             Dim url As String
-            Dim xmlNamespace As System.Text.Encoding
+            Dim enc As System.Text.Encoding
             Dim strGenreId As String
             ' Maps the genre combo's label to the id sent as genreId; both 全商品 and any unlisted
             ' label send 0.
@@ -157,7 +157,7 @@ Partial Public Class frmSeachAffiliate
             End Select
 
             'キーワード検索結果の場合url作成
-            xmlNamespace = System.Text.Encoding.GetEncoding("utf-8")
+            enc = System.Text.Encoding.GetEncoding("utf-8")
             Dim strKeyword As String = Me.txtRakutenSearchKeyword.Text
             url = "http://api.rakuten.co.jp/rws/1.12/rest?"
             url = url + "developerId=" + developerID
@@ -166,7 +166,7 @@ Partial Public Class frmSeachAffiliate
             url = url + "&version=" + version
             ' Only the keyword is URL-encoded, as UTF-8, so a keyword with a space is sent with a
             ' plus sign in its place; the IDs, genre, sort and page text are appended unencoded.
-            url = url + "&keyword=" + System.Web.HttpUtility.UrlEncode(strKeyword, xmlNamespace)
+            url = url + "&keyword=" + System.Web.HttpUtility.UrlEncode(strKeyword, enc)
             url = url + "&imageFlag=1"
             url = url + "&availability=1"
             url = url + "&carrier=1"

@@ -22,8 +22,8 @@ Partial Public Class frmSeachAffiliate
         Dim xml_doc As XmlDocument
         Dim xml_element As XmlElement
         Dim xml_node As XmlNode
-        Dim xml_node2 As XmlNode
-        Dim xml_node3 As XmlNode
+        Dim xml_bodyChildNode As XmlNode
+        Dim xml_itemNode As XmlNode
 
         Dim str_developerID As String
         Dim str_affiliateID As String
@@ -238,18 +238,18 @@ Partial Public Class frmSeachAffiliate
 
                     ' Each child of Body is a container whose own children are scanned. Children
                     ' not named Item are ignored.
-                    For Each xml_node2 In xml_node.ChildNodes()
+                    For Each xml_bodyChildNode In xml_node.ChildNodes()
 
                         Application.DoEvents()
                         Threading.Thread.Sleep(1)
 
                         'アイテムセクション
-                        For Each xml_node3 In xml_node2.ChildNodes()
+                        For Each xml_itemNode In xml_bodyChildNode.ChildNodes()
 
                             Application.DoEvents()
                             Threading.Thread.Sleep(1)
 
-                            If xml_node3.Name = "Item" Then
+                            If xml_itemNode.Name = "Item" Then
                                 Call pr_IniRakutenRankingValue()
 
                                 '順位
@@ -257,7 +257,7 @@ Partial Public Class frmSeachAffiliate
                                     ' A missing tag makes the indexer return Nothing and InnerText
                                     ' throw, so only this field is skipped and the rest of the
                                     ' item still loads.
-                                    pr_strRakutenRankingRank = xml_node3("rank").InnerText
+                                    pr_strRakutenRankingRank = xml_itemNode("rank").InnerText
                                 Catch ex As Exception
 
                                 End Try
@@ -265,20 +265,20 @@ Partial Public Class frmSeachAffiliate
                                 '商品画像
                                 Try
                                     ' Any failure in pb_GetWebImage leaves this row with no image.
-                                    pr_imgRakutenRankingProductImage = pb_GetWebImage(xml_node3(str_smallImageUrl).InnerText)
+                                    pr_imgRakutenRankingProductImage = pb_GetWebImage(xml_itemNode(str_smallImageUrl).InnerText)
                                 Catch ex As Exception
 
                                 End Try
 
                                 '商品名
                                 Try
-                                    pr_strRakutenRankingTitle = xml_node3("itemName").InnerText
+                                    pr_strRakutenRankingTitle = xml_itemNode("itemName").InnerText
                                 Catch ex As Exception
 
                                 End Try
                                 '説明文
                                 Try
-                                    pr_strRakutenRankingSubject = xml_node3("itemCaption").InnerText
+                                    pr_strRakutenRankingSubject = xml_itemNode("itemCaption").InnerText
                                 Catch ex As Exception
 
                                 End Try
@@ -286,7 +286,7 @@ Partial Public Class frmSeachAffiliate
                                 Try
                                     ' affiliateUrl is used both for the grid's link column and as
                                     ' the href of every generated tag.
-                                    pr_strRakutenRankingProductLinkUrl = xml_node3("affiliateUrl").InnerText
+                                    pr_strRakutenRankingProductLinkUrl = xml_itemNode("affiliateUrl").InnerText
                                 Catch ex As Exception
 
                                 End Try
@@ -294,14 +294,14 @@ Partial Public Class frmSeachAffiliate
                                 Try
                                     ' Price and rate are kept as the raw response text, with no
                                     ' numeric parsing or formatting.
-                                    pr_strRakutenRankingPrice = xml_node3("itemPrice").InnerText
+                                    pr_strRakutenRankingPrice = xml_itemNode("itemPrice").InnerText
                                 Catch ex As Exception
 
                                 End Try
 
                                 'アフィリエイト料率
                                 Try
-                                    pr_strRakutenRankingAffiliateRate = xml_node3("affiliateRate").InnerText
+                                    pr_strRakutenRankingAffiliateRate = xml_itemNode("affiliateRate").InnerText
                                 Catch ex As Exception
 
                                 End Try
@@ -314,7 +314,7 @@ Partial Public Class frmSeachAffiliate
 
                                 Try
                                     'タグ生成
-                                    htmlitem = "<img src=""" & HtmlAttributeEncode(xml_node3(str_smallImageUrl).InnerText) & """ alt=""" & HtmlAttributeEncode(pr_strRakutenRankingTitle) & """ border=""0"">"
+                                    htmlitem = "<img src=""" & HtmlAttributeEncode(xml_itemNode(str_smallImageUrl).InnerText) & """ alt=""" & HtmlAttributeEncode(pr_strRakutenRankingTitle) & """ border=""0"">"
 
                                     ' Wraps the image in an anchor. For example, URL U, image S
                                     ' and title T give <a href="U"><img src="S" alt="T"
@@ -450,84 +450,84 @@ Partial Public Class frmSeachAffiliate
         ' All columns share one Try, so if any Add throws, the columns after it are not created.
         Try
             'ボタンカラム
-            Dim Column1 As New DataGridViewButtonColumn
-            Column1.Name = "貼付"
-            Column1.Width = 70
+            Dim dgvDennouBtn As New DataGridViewButtonColumn
+            dgvDennouBtn.Name = "貼付"
+            dgvDennouBtn.Width = 70
             ' With this set, every button shows "貼付" regardless of the cell's value.
-            Column1.UseColumnTextForButtonValue = True
-            Column1.Text = "貼付"
-            dgvDennouSearchResultArea.Columns.Add(Column1)
+            dgvDennouBtn.UseColumnTextForButtonValue = True
+            dgvDennouBtn.Text = "貼付"
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouBtn)
 
-            Dim Column3 As New DataGridViewImageColumn
-            Column3.Name = "電脳卸商品画像"
-            Column3.Width = 150
-            Column3.ValuesAreIcons = False
+            Dim dgvDennouProductImageColumn As New DataGridViewImageColumn
+            dgvDennouProductImageColumn.Name = "電脳卸商品画像"
+            dgvDennouProductImageColumn.Width = 150
+            dgvDennouProductImageColumn.ValuesAreIcons = False
             ' Normal layout draws the image at its own size, clipped to the 150-pixel column and
             ' the 100-pixel row.
-            Column3.ImageLayout = DataGridViewImageCellLayout.Normal
-            Column3.Description = "電脳卸商品画像"
-            dgvDennouSearchResultArea.Columns.Add(Column3)
+            dgvDennouProductImageColumn.ImageLayout = DataGridViewImageCellLayout.Normal
+            dgvDennouProductImageColumn.Description = "電脳卸商品画像"
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouProductImageColumn)
 
-            Dim Column9 As New DataGridViewTextBoxColumn
-            Column9.Name = "DennouTitle"
-            Column9.HeaderText = "商品名"
-            Column9.Width = 200
-            Column9.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column9)
+            Dim dgvDennouTitleColumn As New DataGridViewTextBoxColumn
+            dgvDennouTitleColumn.Name = "DennouTitle"
+            dgvDennouTitleColumn.HeaderText = "商品名"
+            dgvDennouTitleColumn.Width = 200
+            dgvDennouTitleColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouTitleColumn)
 
-            Dim Column12 As New DataGridViewTextBoxColumn
-            Column12.Name = "DennouSubject"
-            Column12.HeaderText = "商品説明"
-            Column12.Width = 200
-            Column12.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column12)
+            Dim dgvDennouSubjectColumn As New DataGridViewTextBoxColumn
+            dgvDennouSubjectColumn.Name = "DennouSubject"
+            dgvDennouSubjectColumn.HeaderText = "商品説明"
+            dgvDennouSubjectColumn.Width = 200
+            dgvDennouSubjectColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouSubjectColumn)
 
-            Dim Column8 As New DataGridViewLinkColumn
-            Column8.Name = "電脳卸商品URL"
-            Column8.Width = 230
+            Dim dgvDennouUrlColumn As New DataGridViewLinkColumn
+            dgvDennouUrlColumn.Name = "電脳卸商品URL"
+            dgvDennouUrlColumn.Width = 230
             ' Clicked links change to the visited colour for as long as the row exists.
-            Column8.TrackVisitedState = True
-            Column8.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column8)
-            Column8.LinkBehavior = LinkBehavior.AlwaysUnderline  ' after Add: Mono's setter needs the grid
+            dgvDennouUrlColumn.TrackVisitedState = True
+            dgvDennouUrlColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouUrlColumn)
+            dgvDennouUrlColumn.LinkBehavior = LinkBehavior.AlwaysUnderline  ' after Add: Mono's setter needs the grid
 
-            Dim Column13 As New DataGridViewTextBoxColumn
-            Column13.Name = "DennouValue"
-            Column13.HeaderText = "価格"
-            Column13.Width = 80
-            Column13.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column13)
+            Dim dgvDennouValueColumn As New DataGridViewTextBoxColumn
+            dgvDennouValueColumn.Name = "DennouValue"
+            dgvDennouValueColumn.HeaderText = "価格"
+            dgvDennouValueColumn.Width = 80
+            dgvDennouValueColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouValueColumn)
 
-            Dim Column4 As New DataGridViewTextBoxColumn
-            Column4.Name = "DennouProductsCount"
-            Column4.HeaderText = "在庫数"
-            Column4.Width = 80
-            Column4.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column4)
+            Dim dgvDennouProductsCountColumn As New DataGridViewTextBoxColumn
+            dgvDennouProductsCountColumn.Name = "DennouProductsCount"
+            dgvDennouProductsCountColumn.HeaderText = "在庫数"
+            dgvDennouProductsCountColumn.Width = 80
+            dgvDennouProductsCountColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouProductsCountColumn)
 
-            Dim Column5 As New DataGridViewTextBoxColumn
-            Column5.Name = "DennouBuyState"
-            Column5.HeaderText = "販売状況"
-            Column5.Width = 80
-            Column5.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column5)
+            Dim dgvDennouBuyStateColumn As New DataGridViewTextBoxColumn
+            dgvDennouBuyStateColumn.Name = "DennouBuyState"
+            dgvDennouBuyStateColumn.HeaderText = "販売状況"
+            dgvDennouBuyStateColumn.Width = 80
+            dgvDennouBuyStateColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouBuyStateColumn)
 
-            Dim Column6 As New DataGridViewTextBoxColumn
-            Column6.Name = "DennouSendState"
-            Column6.HeaderText = "送付までの間隔"
-            Column6.Width = 120
-            Column6.ReadOnly = True
-            dgvDennouSearchResultArea.Columns.Add(Column6)
+            Dim dgvDennouSendStateColumn As New DataGridViewTextBoxColumn
+            dgvDennouSendStateColumn.Name = "DennouSendState"
+            dgvDennouSendStateColumn.HeaderText = "送付までの間隔"
+            dgvDennouSendStateColumn.Width = 120
+            dgvDennouSendStateColumn.ReadOnly = True
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouSendStateColumn)
 
-            Dim column20 As New DataGridViewTextBoxColumn
-            column20.Name = "DennouHtmlTag"
-            column20.HeaderText = "HTMLタグ"
-            column20.Width = 80
-            column20.ReadOnly = True
+            Dim dgvDennouHtmlTagColumn As New DataGridViewTextBoxColumn
+            dgvDennouHtmlTagColumn.Name = "DennouHtmlTag"
+            dgvDennouHtmlTagColumn.HeaderText = "HTMLタグ"
+            dgvDennouHtmlTagColumn.Width = 80
+            dgvDennouHtmlTagColumn.ReadOnly = True
             ' The HTML tag column is hidden from view, but its cell value can still be read
             ' through the grid.
-            column20.Visible = False
-            dgvDennouSearchResultArea.Columns.Add(column20)
+            dgvDennouHtmlTagColumn.Visible = False
+            dgvDennouSearchResultArea.Columns.Add(dgvDennouHtmlTagColumn)
         Catch ex As Exception
 
         End Try

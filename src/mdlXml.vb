@@ -198,12 +198,12 @@ Module mdlXml
     End Sub
 
     '==============================================
-    '関数名  : pb_strReadAffiliateIdListXmlData
+    '関数名  : pb_ReadAffiliateIdListXmlData
     '機能    : アフィリID情報をXMLデータタイプで読み込みます.
     '返り値  : なし
     '備考    : 
     '==============================================
-    Public Sub pb_strReadAffiliateIdListXmlData()
+    Public Sub pb_ReadAffiliateIdListXmlData()
 
         ' Clears every credential before reading, so values from an earlier load never survive.
         ' Any field the file cannot supply stays an empty string.
@@ -406,12 +406,12 @@ Module mdlXml
     End Sub
 
     '==============================================
-    '関数名  : pb_strReadWaitTimeOutXmlData
+    '関数名  : pb_ReadWaitTimeOutXmlData
     '機能    : 待ち時間を保持するXMLデータを読み込みます.
     '返り値  : なし
     '備考    : 
     '==============================================
-    Public Sub pb_strReadWaitTimeOutXmlData()
+    Public Sub pb_ReadWaitTimeOutXmlData()
 
         '======================================
         'タイムアウトまでの時間初期値設定
