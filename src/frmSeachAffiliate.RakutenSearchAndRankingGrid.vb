@@ -214,7 +214,7 @@ Partial Public Class frmSeachAffiliate
                             ' the old value.
                             pr_strRakutenProductsCount = bodyChildNodes("count").InnerText
                         Catch ex As Exception
-                            pr_strRakutenProductsCount = CStr(0)
+                            pr_strRakutenProductsCount = "0"
                         End Try
                         Me.tslRakutenProductsCount.Text = pr_strRakutenProductsCount
 

@@ -11,7 +11,7 @@ Public Class frmSettingMarquee
         Dim str16 As String = ""
 
         Try
-            With CType(New ColorDialog(), ColorDialog)
+            With New ColorDialog()
                 .FullOpen = True
                 .AnyColor = True
                 .SolidColorOnly = True
@@ -22,9 +22,9 @@ Public Class frmSettingMarquee
                 ' gives "#FF8000".
                 If .ShowDialog() = DialogResult.OK Then
                     ''16進数のRGBコードを表す文字列
-                    str16 = "#" & CType(.Color.R, [Byte]).ToString("X2") & _
-                            CType(.Color.G, [Byte]).ToString("X2") & _
-                            CType(.Color.B, [Byte]).ToString("X2")
+                    str16 = "#" & .Color.R.ToString("X2") & _
+                            .Color.G.ToString("X2") & _
+                            .Color.B.ToString("X2")
                 End If
 
                 .Dispose()
