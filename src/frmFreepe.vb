@@ -6,10 +6,7 @@ Public Class frmFreepe
     '****************************************************************
     Private Sub frmFreepe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim pr_dtbFreepe As New DataTable
-            pr_dtbFreepe = frmMain.dgvSiteList.DataSource
-            dgvSiteList.DataSource = pr_dtbFreepe
-            pr_dtbFreepe.Dispose()
+            dgvSiteList.DataSource = frmMain.dgvSiteList.DataSource
         Catch ex As Exception
 
         End Try

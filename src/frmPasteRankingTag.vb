@@ -22,13 +22,7 @@ Public Class frmPasteRankingTag
 
             ' The grid is bound to the main form's grid data source, so both grids show the same
             ' rows.
-            Dim dtRankingTag As New DataTable
-
-            dtRankingTag = frmMain.dgvRankingTag.DataSource
-
-            dgvRankingTag.DataSource = dtRankingTag
-
-            dtRankingTag.Dispose()
+            dgvRankingTag.DataSource = frmMain.dgvRankingTag.DataSource
 
         Catch ex As Exception
 

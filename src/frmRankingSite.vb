@@ -142,7 +142,7 @@ Public Class frmRankingSite
         Try
 
             Dim drNew As DataRow
-            Dim dtTableW As New DataTable
+            Dim dtTableW As DataTable
 
             ' The grid is bound to a DataTable, so adding a row to it makes the new entry show in
             ' the grid.

@@ -50,7 +50,6 @@ Partial Public Class frmSeachAffiliate
         End Try
 
         Dim dtmNow As Date
-        Dim objEncoding As Encoding
         Dim operation As String
         Dim version As String
         Dim accessKeyId As String
@@ -223,7 +222,6 @@ Partial Public Class frmSeachAffiliate
                 itemCondition = ""
             End If
 
-            objEncoding = Encoding.GetEncoding("utf-8")
             searchKeyword = txtAmazonSearchKeyword.Text
 
             dtmNow = DateTime.UtcNow
@@ -422,7 +420,6 @@ Partial Public Class frmSeachAffiliate
         ' An empty map returns an empty string early. Without this, the trailing-& trim below
         ' would call Substring with length -1.
         If 0 = sortedParamMap.Count Then
-            strBuilder.Append("")
             Return strBuilder.ToString()
         End If
 

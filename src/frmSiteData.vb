@@ -141,7 +141,7 @@ Public Class frmSiteData
     Private Sub pr_SiteData_AddNew()
         Try
             Dim r As DataRow
-            Dim dt As New DataTable
+            Dim dt As DataTable
             dt = CType(frmMain.dgvSiteList.DataSource, DataTable)
             r = dt.NewRow()
             r("サイトタイトル") = txtSiteTitle.Text

@@ -24,12 +24,8 @@ Public Class frmSiteLink
         End Try
         'リストデータテーブル
         Try
-            Dim dt As New DataTable
-            ' The grid binds to the same DataTable object as the main form's grid, not to a copy,
-            ' so the New table made on the line above is discarded at once.
-            dt = frmMain.dgvSiteList.DataSource
-            dgvSiteList.DataSource = dt
-            dt.Dispose()
+            ' The grid binds to the same DataTable object as the main form's grid, not to a copy.
+            dgvSiteList.DataSource = frmMain.dgvSiteList.DataSource
         Catch ex As System.Exception
         End Try
         'データグリット基本設定処理

@@ -30,7 +30,7 @@ Module mdlXml
         ' it has none, DataSource is not a DataTable or the file can't be written, the exception
         ' goes on to the caller.
         Try
-            Dim objDataTableToXml As New DataTable
+            Dim objDataTableToXml As DataTable
 
             'データセットの格納
             objDataTableToXml = CType(frmMain.dgvSiteList.DataSource, DataTable)
@@ -65,7 +65,7 @@ Module mdlXml
         ' Uses the same steps as the site save, but for the table bound to the ranking data grid
         ' and the ranking data path; a failure also goes on to the caller.
         Try
-            Dim objDataTableToXml As New DataTable
+            Dim objDataTableToXml As DataTable
 
             'データセットの格納
             objDataTableToXml = CType(frmMain.dgvRankingData.DataSource, DataTable)
@@ -100,7 +100,7 @@ Module mdlXml
         ' Uses the same steps as the site save, but for the table bound to the ranking tag grid
         ' and the ranking tag path, and a failure is swallowed.
         Try
-            Dim objDataTableToXml As New DataTable
+            Dim objDataTableToXml As DataTable
 
             'データセットの格納
             objDataTableToXml = CType(frmMain.dgvRankingTag.DataSource, DataTable)
@@ -174,7 +174,7 @@ Module mdlXml
         ' Uses the same steps as the site save, but for the table bound to the login info grid and
         ' the login info path, and a failure is swallowed.
         Try
-            Dim objDataTableToXml As New DataTable
+            Dim objDataTableToXml As DataTable
 
             'データセットの格納
             objDataTableToXml = CType(frmMain.dgvMakeLoginInfo.DataSource, DataTable)
