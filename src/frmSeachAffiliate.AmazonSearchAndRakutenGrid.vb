@@ -264,11 +264,11 @@ Partial Public Class frmSeachAffiliate
 
             ' The URL uses the same encoded, ordered query that is signed next. The signature is
             ' appended afterwards, so it is never part of the signed text.
-            requestUrl = "http://" & "webservices.amazon.co.jp" & "/onca/xml?" & request
+            requestUrl = "http://" & endpoint & "/onca/xml?" & request
 
             ' The string to sign is the method, host, path and canonical query, joined by single
-            ' line feeds with no trailing newline. The host here must match the one in requestUrl,
-            ' or the service will reject the signature.
+            ' line feeds with no trailing newline. The host is the endpoint that requestUrl uses, as
+            ' the service needs for the signature to match.
             request = "GET" & vbLf & _
             endpoint & vbLf & _
              "/onca/xml" & vbLf & _

@@ -79,7 +79,7 @@ Public Class frmSettingHr
         Try
             ' Replaces the source view's selection, or inserts at its caret, with the tag followed
             ' by a carriage return and line feed.
-            frmMain.rtbHtmlTag.SelectedText = strHtml & Chr(13) & Chr(10)
+            frmMain.rtbHtmlTag.SelectedText = strHtml & vbCrLf
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
