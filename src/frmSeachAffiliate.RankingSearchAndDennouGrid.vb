@@ -423,9 +423,6 @@ Partial Public Class frmSeachAffiliate
             pr_strDennouBuyState = "0"
             pr_strDennouHtmlTag = ""
 
-            Exit Sub
-
-
         Catch ex As Exception
 
         End Try

@@ -145,9 +145,6 @@ Module mdlXml
 
             End Try
 
-            If objDsReadPingServerXml.Tables.Count <= 0 Then
-            End If
-
             ' Takes the first column of the first row of the first table, which is the first
             ' server entry. With no table or no row the indexer throws, and the outer Catch keeps
             ' the empty result. A null cell converts to an empty string.
