@@ -74,8 +74,8 @@ Partial Public Class frmSeachAffiliate
         Dim xmlAmazonNode, xmlAmazonCntNode As XmlNode
         Dim xmlAmazonProductDetail As XmlElement
 
-        Dim strAmazonAdded As String
-        Dim strAmazonAddUrl As String
+        Dim strAmazonImgTag As String
+        Dim strAmazonImageLinkTag As String
 
         ' Any exception from here on, such as a network or XML failure, lands in the Catch at the
         ' end. The search then stops with its message, and the grid stays cleared.
@@ -355,18 +355,18 @@ Partial Public Class frmSeachAffiliate
                                 pr_strAmazonZaiko = ""
                             End If
 
-                            strAmazonAdded = ""
-                            strAmazonAddUrl = ""
+                            strAmazonImgTag = ""
+                            strAmazonImageLinkTag = ""
 
                             ' The image tag and the linked-image tag are built only when the image
                             ' URL element exists. Otherwise both stay empty, and the image-only
                             ' option yields an empty tag.
                             Try
-                                strAmazonAdded = "<img src=" & """" & HttpUtility.HtmlAttributeEncode(xmlAmazonCntNode(responsegroup)("URL").InnerText) & """" & _
+                                strAmazonImgTag = "<img src=" & """" & HttpUtility.HtmlAttributeEncode(xmlAmazonCntNode(responsegroup)("URL").InnerText) & """" & _
                                 " " & "alt=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonTitle) & """" & _
                                 " " & "border=" & """" & "0" & """" & ">"
-                                strAmazonAddUrl = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
-                                strAmazonAdded & _
+                                strAmazonImageLinkTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
+                                strAmazonImgTag & _
                                 "</a>"
                             Catch ex As Exception
                             End Try
@@ -377,7 +377,7 @@ Partial Public Class frmSeachAffiliate
                                 ' text link.
                                 Select Case cmbAmazonLinkTag.Text
                                     Case "画像リンク"
-                                        pr_strAmazonHtmlTag = strAmazonAddUrl
+                                        pr_strAmazonHtmlTag = strAmazonImageLinkTag
                                     Case "テキストリンク"
                                         pr_strAmazonHtmlTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
                                         HttpUtility.HtmlEncode(pr_strAmazonTitle) & _
@@ -386,12 +386,12 @@ Partial Public Class frmSeachAffiliate
                                         pr_strAmazonHtmlTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
                                         HttpUtility.HtmlEncode(pr_strAmazonTitle) & _
                                         "</a>"
-                                        pr_strAmazonHtmlTag = strAmazonAddUrl & "<br>" & pr_strAmazonHtmlTag
+                                        pr_strAmazonHtmlTag = strAmazonImageLinkTag & "<br>" & pr_strAmazonHtmlTag
                                     Case Else
                                         pr_strAmazonHtmlTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
                                         HttpUtility.HtmlEncode(pr_strAmazonTitle) & _
                                         "</a>"
-                                        pr_strAmazonHtmlTag = strAmazonAddUrl & "<br>" & pr_strAmazonHtmlTag
+                                        pr_strAmazonHtmlTag = strAmazonImageLinkTag & "<br>" & pr_strAmazonHtmlTag
                                 End Select
                             Catch ex As Exception
                             End Try

@@ -427,14 +427,14 @@ Partial Public Class frmSeachAffiliate
         'ビットンのコピー列//////////////////////////////
         Try
 
-            Dim dgridvewBtnColAmazonCopy As New DataGridViewButtonColumn
-            dgridvewBtnColAmazonCopy.Name = "貼付"
-            dgridvewBtnColAmazonCopy.Width = 70
+            Dim dgvBtnColAmazonCopy As New DataGridViewButtonColumn
+            dgvBtnColAmazonCopy.Name = "貼付"
+            dgvBtnColAmazonCopy.Width = 70
             ' Every button shows the column's Text "貼付", whatever value the cell holds. The click
             ' handler finds the button by the column Name, which is the same text.
-            dgridvewBtnColAmazonCopy.UseColumnTextForButtonValue = True
-            dgridvewBtnColAmazonCopy.Text = "貼付"
-            dgvAmazonSearchResultArea.Columns.Add(dgridvewBtnColAmazonCopy)
+            dgvBtnColAmazonCopy.UseColumnTextForButtonValue = True
+            dgvBtnColAmazonCopy.Text = "貼付"
+            dgvAmazonSearchResultArea.Columns.Add(dgvBtnColAmazonCopy)
             'イメージ
             Dim dgvColumnAmazonNewImage As New DataGridViewImageColumn
             dgvColumnAmazonNewImage.Name = "Amazon商品画像"

@@ -268,13 +268,13 @@ Partial Public Class frmSeachAffiliate
                                         ' Built before the tag choice; if the image element is
                                         ' missing, the img line throws and both strings stay
                                         ' empty, so an image link comes out empty.
-                                        Dim Rakuten As String = ""
-                                        Dim RakutenImage As String = ""
+                                        Dim strRakutenImgTag As String = ""
+                                        Dim strRakutenImageLinkTag As String = ""
                                         Try
                                             ' Chr(34) supplies the double quotes around each
                                             ' attribute value.
-                                            Rakuten = "<img src=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(itemsChildNodes(image).InnerText) + Chr(34) + " alt=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenTitle) + Chr(34) + " border=" + Chr(34) + "0" + Chr(34) + ">"
-                                            RakutenImage = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + Rakuten + "</a>"
+                                            strRakutenImgTag = "<img src=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(itemsChildNodes(image).InnerText) + Chr(34) + " alt=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenTitle) + Chr(34) + " border=" + Chr(34) + "0" + Chr(34) + ">"
+                                            strRakutenImageLinkTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + strRakutenImgTag + "</a>"
                                         Catch ex As Exception
 
                                         End Try
@@ -286,15 +286,15 @@ Partial Public Class frmSeachAffiliate
                                             ' text anchor.
                                             Select Case Me.cmbRakutenLinkTag.Text
                                                 Case "画像リンク"
-                                                    pr_strRakutenHtmlTag = RakutenImage
+                                                    pr_strRakutenHtmlTag = strRakutenImageLinkTag
                                                 Case "テキストリンク"
                                                     pr_strRakutenHtmlTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + System.Web.HttpUtility.HtmlEncode(pr_strRakutenTitle) + "</a>"
                                                 Case "画像+テキストリンク"
                                                     pr_strRakutenHtmlTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + System.Web.HttpUtility.HtmlEncode(pr_strRakutenTitle) + "</a>"
-                                                    pr_strRakutenHtmlTag = RakutenImage + "<br>" + pr_strRakutenHtmlTag
+                                                    pr_strRakutenHtmlTag = strRakutenImageLinkTag + "<br>" + pr_strRakutenHtmlTag
                                                 Case Else
                                                     pr_strRakutenHtmlTag = "<a href=" + Chr(34) + System.Web.HttpUtility.HtmlAttributeEncode(pr_strRakutenProductLinkUrl) + Chr(34) + ">" + System.Web.HttpUtility.HtmlEncode(pr_strRakutenTitle) + "</a>"
-                                                    pr_strRakutenHtmlTag = RakutenImage + "<br>" + pr_strRakutenHtmlTag
+                                                    pr_strRakutenHtmlTag = strRakutenImageLinkTag + "<br>" + pr_strRakutenHtmlTag
                                             End Select
                                         Catch ex As Exception
 

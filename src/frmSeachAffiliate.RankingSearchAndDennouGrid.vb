@@ -309,17 +309,17 @@ Partial Public Class frmSeachAffiliate
                                 ' Both strings start empty, so if the small image element is
                                 ' missing the tag cases below still concatenate strings rather
                                 ' than Nothing, producing text-only output.
-                                Dim htmlitem As String = ""
-                                Dim tmpHtml As String = ""
+                                Dim imgHtml As String = ""
+                                Dim imageLinkHtml As String = ""
 
                                 Try
                                     'タグ生成
-                                    htmlitem = "<img src=""" & HtmlAttributeEncode(xml_itemNode(str_smallImageUrl).InnerText) & """ alt=""" & HtmlAttributeEncode(pr_strRakutenRankingTitle) & """ border=""0"">"
+                                    imgHtml = "<img src=""" & HtmlAttributeEncode(xml_itemNode(str_smallImageUrl).InnerText) & """ alt=""" & HtmlAttributeEncode(pr_strRakutenRankingTitle) & """ border=""0"">"
 
                                     ' Wraps the image in an anchor. For example, URL U, image S
                                     ' and title T give <a href="U"><img src="S" alt="T"
                                     ' border="0"></a>, each value HTML-encoded.
-                                    tmpHtml = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & htmlitem & "</a>"
+                                    imageLinkHtml = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & imgHtml & "</a>"
 
                                 Catch ex As Exception
 
@@ -333,7 +333,7 @@ Partial Public Class frmSeachAffiliate
                                     Select Case cmbRakutenRankingLinkTag.Text
                                         Case "画像リンク"
 
-                                            pr_strRakutenRankingHtmlTag = tmpHtml
+                                            pr_strRakutenRankingHtmlTag = imageLinkHtml
 
                                         Case "テキストリンク"
 
@@ -345,12 +345,12 @@ Partial Public Class frmSeachAffiliate
                                             pr_strRakutenRankingHtmlTag = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & HtmlEncode(pr_strRakutenRankingTitle) & "</a>"
                                             ' The image anchor comes first, then a line break,
                                             ' then the text anchor built on the previous line.
-                                            pr_strRakutenRankingHtmlTag = tmpHtml & "<br>" & pr_strRakutenRankingHtmlTag
+                                            pr_strRakutenRankingHtmlTag = imageLinkHtml & "<br>" & pr_strRakutenRankingHtmlTag
 
                                         Case Else
 
                                             pr_strRakutenRankingHtmlTag = "<a href=""" & HtmlAttributeEncode(pr_strRakutenRankingProductLinkUrl) & """>" & HtmlEncode(pr_strRakutenRankingTitle) & "</a>"
-                                            pr_strRakutenRankingHtmlTag = tmpHtml & "<br>" & pr_strRakutenRankingHtmlTag
+                                            pr_strRakutenRankingHtmlTag = imageLinkHtml & "<br>" & pr_strRakutenRankingHtmlTag
 
                                     End Select
 
