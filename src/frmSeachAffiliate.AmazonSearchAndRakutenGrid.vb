@@ -64,7 +64,7 @@ Partial Public Class frmSeachAffiliate
         Dim signatureOriginalBytes As Byte()
         Dim signature As String
         Dim timestamp As String
-        Dim responsegroup As String
+        Dim imageElementName As String
         Dim searchIndex As String
         Dim itemCondition As String
         Dim sort As String
@@ -95,10 +95,9 @@ Partial Public Class frmSeachAffiliate
             ' inside it.
             SplitContainer2.Enabled = False
             dgvAmazonSearchResultArea.Rows.Clear()
-            ' This value is not sent as the ResponseGroup parameter, which is fixed at Medium
-            ' below. It is used only as the child element name to read when picking each item's
-            ' image URL.
-            responsegroup = "SmallImage"
+            ' The child element of each item whose URL is read for its image. It is not sent;
+            ' the ResponseGroup parameter is fixed at Medium below.
+            imageElementName = "SmallImage"
 
             ' Maps the display label of the category combo to a SearchIndex value. Any label not
             ' listed, including an empty selection, falls back to Blended.
@@ -331,7 +330,7 @@ Partial Public Class frmSeachAffiliate
                             ' If the image element or its download fails, the row is still added
                             ' with no image.
                             Try
-                                pr_imgAmazonProductImage = pb_GetWebImage(xmlAmazonCntNode(responsegroup)("URL").InnerText)
+                                pr_imgAmazonProductImage = pb_GetWebImage(xmlAmazonCntNode(imageElementName)("URL").InnerText)
                             Catch ex As Exception
                             End Try
 
@@ -362,7 +361,7 @@ Partial Public Class frmSeachAffiliate
                             ' URL element exists. Otherwise both stay empty, and the image-only
                             ' option yields an empty tag.
                             Try
-                                strAmazonImgTag = "<img src=" & """" & HttpUtility.HtmlAttributeEncode(xmlAmazonCntNode(responsegroup)("URL").InnerText) & """" & _
+                                strAmazonImgTag = "<img src=" & """" & HttpUtility.HtmlAttributeEncode(xmlAmazonCntNode(imageElementName)("URL").InnerText) & """" & _
                                 " " & "alt=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonTitle) & """" & _
                                 " " & "border=" & """" & "0" & """" & ">"
                                 strAmazonImageLinkTag = "<a href=" & """" & HttpUtility.HtmlAttributeEncode(pr_strAmazonProductLinkUrl) & """" & ">" & _
